@@ -82,7 +82,7 @@ Public Class Form1
 
         ' Timer is seconds since midnight. At 9:00:00 it is 32400, so a 9:30 start leaves 1800
         ' seconds.
-        Time_Till_Shoot_Begins = Time_of_Shoot_Seconds - Timer
+        Time_Till_Shoot_Begins = Time_of_Shoot_Seconds - Microsoft.VisualBasic.Timer
 
         If Time_Till_Shoot_Begins < 0 Then
             MsgBox("The time you select must be later than the present time of day")

@@ -65,11 +65,11 @@ Public Class Form4
         Me.ResetMouseEventArgs()
 
         'Initialize all Timer Variables to be used for duration of shooting
-        Duration_Start = Timer
+        Duration_Start = Microsoft.VisualBasic.Timer
         ' Equal break times mean no break is subtracted until one is recorded.
-        Duration_End = Timer
-        Duration_Break_Start = Timer
-        Duration_Break_End = Timer
+        Duration_End = Microsoft.VisualBasic.Timer
+        Duration_Break_Start = Microsoft.VisualBasic.Timer
+        Duration_Break_End = Microsoft.VisualBasic.Timer
         Duration_First_End_Flag = True
         Duration_Time_Average = 0
         Duration_Time_Average_EndCount = 0
@@ -769,7 +769,7 @@ Early_Exit_Reset:
         ' duration runs from one Start press to the next, less any break.
         If Duration_First_End_Flag = True Then
 
-            Duration_Start = Timer
+            Duration_Start = Microsoft.VisualBasic.Timer
             Duration_Label.Visible = False
             Duration_First_End_Flag = False
             Exit Sub
@@ -781,7 +781,7 @@ Early_Exit_Reset:
 
         End If
 
-        Duration_End = Timer
+        Duration_End = Microsoft.VisualBasic.Timer
 
         ' Timer is seconds since midnight. Example: start 36000, end 36300 and a break from 36100
         ' to 36160 give 240 s, shown as 04:00. A second end of 300 s makes the average 540 / 2 =
@@ -805,9 +805,9 @@ Early_Exit_Reset:
 
         ' Break start and end are made equal, so a Start with no break in between subtracts
         ' nothing.
-        Duration_Start = Timer
-        Duration_Break_Start = Timer
-        Duration_Break_End = Timer
+        Duration_Start = Microsoft.VisualBasic.Timer
+        Duration_Break_Start = Microsoft.VisualBasic.Timer
+        Duration_Break_End = Microsoft.VisualBasic.Timer
         Duration_Break_Started_Flag = False
 
 

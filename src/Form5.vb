@@ -104,7 +104,7 @@ Public Class Form5
             ' Only the first start records the break start time. A restart after Clear keeps the
             ' earlier value.
             If Duration_Break_Started_Flag = False Then
-                Duration_Break_Start = Timer
+                Duration_Break_Start = Microsoft.VisualBasic.Timer
                 Duration_Break_Started_Flag = True
             End If
 
@@ -198,7 +198,7 @@ Public Class Form5
         Pause_Timer.ResetForeColor()
         Me.ResetMouseEventArgs()
         Pause_Flash_Timer2.Enabled = False
-        Duration_Break_End = Timer
+        Duration_Break_End = Microsoft.VisualBasic.Timer
         Form4.Show()
         Me.Close()
 

@@ -1,0 +1,25 @@
+#!/usr/bin/env bash
+# Builds Low Res Timer 11 and starts it under Mono (bash run.sh), or builds it and runs its
+# tests (bash run.sh test), on the stand-ins of stubs/: the Windows mixer (libwinmm.so, built
+# beside the program), the sound card (ALSA's null device) and, where no display is given,
+# a desktop (Xvfb with the openbox window manager).
+set -e
+cd "$(dirname "$0")"
+if [ -z "${DISPLAY:-}" ]; then
+  exec xvfb-run -a -s "-screen 0 1024x768x24 -nolisten tcp" bash "$0" --desktop "$@"
+fi
+if [ "${1:-}" = --desktop ]; then
+  shift
+  openbox >/dev/null 2>&1 &
+  sleep 1
+fi
+export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$PWD/stubs/asound.conf"
+if [ "${1:-}" = test ]; then
+  dotnet build tests
+  gcc -shared -fPIC -o tests/bin/Debug/net48/libwinmm.so stubs/winmm.c
+  dotnet test tests --no-build
+else
+  dotnet build src
+  gcc -shared -fPIC -o src/bin/Debug/net48/libwinmm.so stubs/winmm.c
+  mono src/bin/Debug/net48/LowResTimer11.exe
+fi
