@@ -118,6 +118,7 @@ Partial Class Form3
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.White
+        Me.CancelButton = Me.EscapeButton
         Me.ClientSize = New System.Drawing.Size(1016, 760)
         Me.ControlBox = False
         Me.Controls.Add(Me.Timer)

@@ -279,6 +279,7 @@ Partial Class Form4
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 14.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.Red
+        Me.CancelButton = Me.Cancel_Button
         Me.ClientSize = New System.Drawing.Size(1024, 768)
         Me.ControlBox = False
         Me.Controls.Add(Me.Duration_Label)

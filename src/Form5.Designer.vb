@@ -161,6 +161,7 @@ Partial Class Form5
         Me.AutoScaleDimensions = New System.Drawing.SizeF(96.0!, 96.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Dpi
         Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.CancelButton = Me.EscapeButton
         Me.ClientSize = New System.Drawing.Size(1016, 760)
         Me.ControlBox = False
         Me.Controls.Add(Me.EscapeButton)
