@@ -63,10 +63,10 @@ Public Class Form1
     Dim TTS_SecondValue As Integer = 0
 
     ''' <summary>
-    ''' This handles TextChanged, not SelectedIndexChanged, so it also runs when Text is set from
-    ''' code.
+    ''' This handles SelectedIndexChanged, so it also runs when Text is set from code and selects
+    ''' an item.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.TextChanged
+    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
 
         ' An empty selection is Nothing, and Nothing compares equal to "" in VB, so the typed Text
         ' is used instead. The other combo handlers use the same fallback.
