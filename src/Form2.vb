@@ -96,7 +96,7 @@ Public Class Form2
     Public Sub Makeup_Timer_Start()
 
         'Hold cursor
-        Cursor_Position(Form.ActiveForm)
+        Cursor_Position(Me)
 
         'Get time for makeup
         MakeupMatchTime = TimePerEnd / ArrowsPerEnd * MakeupArrows

@@ -108,7 +108,7 @@ Public Class Makeup_Startup
             Me.Refresh()
             System.Threading.Thread.Sleep(50)
         Next
-        Form2.Activate() : Me.Hide()
+        Form2.Activate() : Me.DialogResult = DialogResult.OK
     End Sub
     Public Sub Cursor_Clip_Routine()
         Cursor.Clip = Shape1
