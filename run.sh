@@ -17,7 +17,9 @@ export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$PWD/stubs/asound.conf"
 if [ "${1:-}" = test ]; then
   dotnet build tests
   gcc -shared -fPIC -o tests/bin/Debug/net48/libwinmm.so stubs/winmm.c
-  dotnet test tests --no-build
+  # The tests keep the settings that they save in a folder of their own.
+  settings=$(mktemp -d)
+  XDG_CONFIG_HOME="$settings" XDG_DATA_HOME="$settings" dotnet test tests --no-build
 else
   dotnet build src
   gcc -shared -fPIC -o src/bin/Debug/net48/libwinmm.so stubs/winmm.c
