@@ -1,0 +1,140 @@
+Imports System.Diagnostics
+Imports System.Reflection
+Imports System.Threading
+
+''' <summary>
+''' Starts the program once, from its own entry point, on a UI thread that all tests share, and
+''' hands each step to that thread, where the program's My.Forms instances live. A message box
+''' that a step raises is answered from the test's thread, as its user would.
+''' </summary>
+Public Module Ui
+    Private Setup As Form
+    Private Parked As Control
+
+    Public Sub Start()
+        If Setup IsNot Nothing Then Return
+        Dim program As New Thread(Sub() GetType(Form1).Assembly.EntryPoint.Invoke(Nothing, New Object() {New String() {}}))
+        program.IsBackground = True
+        program.SetApartmentState(ApartmentState.STA)
+        program.Start()
+        Dim deadline = DateTime.Now.AddSeconds(30)
+        Do Until Setup IsNot Nothing AndAlso Setup.IsHandleCreated
+            If DateTime.Now > deadline Then Throw New TimeoutException("Form1 did not open")
+            Thread.Sleep(50)
+            Setup = Application.OpenForms.OfType(Of Form1)().FirstOrDefault()
+        Loop
+        ' Form1 loses its handle when it hides, so the steps go through a control of their own,
+        ' made on the program's thread (while Form1's handle is new, Invoke may run in place).
+        Do Until Parked IsNot Nothing
+            Thread.Sleep(50)
+            Parked = CType(Setup.Invoke(New Func(Of Control)(Function()
+                                                                 If Thread.CurrentThread IsNot program Then Return Nothing
+                                                                 Dim target As New Control()
+                                                                 target.CreateControl()
+                                                                 Return target
+                                                             End Function)), Control)
+        Loop
+        WaitFor(Function() Setup.Visible AndAlso Form.ActiveForm Is Setup)
+    End Sub
+
+    ''' <summary>Runs a step on the program's thread and waits for it.</summary>
+    Public Sub Run(ByVal stepToRun As Action)
+        Parked.Invoke(stepToRun)
+    End Sub
+
+    Public Function Run(Of T)(ByVal stepToRun As Func(Of T)) As T
+        Return CType(Parked.Invoke(stepToRun), T)
+    End Function
+
+    ''' <summary>Starts a step that waits on a message box or dialog, without waiting for it.</summary>
+    Public Sub Post(ByVal stepToRun As Action)
+        Parked.BeginInvoke(stepToRun)
+    End Sub
+
+    ''' <summary>Waits until a condition, checked on the program's thread, holds.</summary>
+    Public Sub WaitFor(ByVal condition As Func(Of Boolean), Optional ByVal seconds As Integer = 30)
+        Dim deadline = DateTime.Now.AddSeconds(seconds)
+        Do Until Run(condition)
+            If DateTime.Now > deadline Then Throw New TimeoutException("condition not met")
+            Thread.Sleep(10)
+        Loop
+    End Sub
+
+    ''' <summary>Waits until a form is on screen and active, as a user would before pressing a key.</summary>
+    Public Sub Shown(ByVal target As Func(Of Form))
+        WaitFor(Function() target().Visible AndAlso Form.ActiveForm Is target())
+    End Sub
+
+    ''' <summary>Waits for a message box and returns its caption and text as "caption: text".</summary>
+    Public Function Question() As String
+        WaitFor(Function() Box() IsNot Nothing AndAlso Box().Visible)
+        Return Run(Function() Box().Text & ": " & CStr(Box().GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box())))
+    End Function
+
+    ''' <summary>Presses a button of the open message box and returns what the box asked.</summary>
+    Public Function Answer(ByVal button As String) As String
+        Dim asked = Question()
+        Post(Sub() Box().Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick())
+        WaitFor(Function() Box() Is Nothing)
+        Return asked
+    End Function
+
+    Private Function Box() As Form
+        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+    End Function
+
+    ''' <summary>Presses a key on a form: dialog keys such as Escape first, then the form's KeyDown.</summary>
+    Public Sub Press(ByVal form As Form, ByVal key As Keys)
+        Dim dialogKey = GetType(Form).GetMethod("ProcessDialogKey", BindingFlags.NonPublic Or BindingFlags.Instance)
+        If Not CBool(dialogKey.Invoke(form, New Object() {key})) Then
+            GetType(Control).GetMethod("OnKeyDown", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form, New Object() {New KeyEventArgs(key)})
+        End If
+    End Sub
+
+    ''' <summary>Shortens each of a form's timers to a millisecond, so a count of seconds runs in moments.</summary>
+    Public Sub Fast(ByVal form As Form)
+        For Each field In form.GetType().GetFields(BindingFlags.NonPublic Or BindingFlags.Instance)
+            If field.FieldType Is GetType(System.Windows.Forms.Timer) Then CType(field.GetValue(form), System.Windows.Forms.Timer).Interval = 1
+        Next
+    End Sub
+
+    ''' <summary>Closes every other form and brings the setup menu back with the FITA INDOOR values.</summary>
+    Public Sub Home()
+        Start()
+        Run(Sub()
+                For Each open In Application.OpenForms.Cast(Of Form)().Where(Function(f) Not TypeOf f Is Form1).ToList()
+                    open.Close()
+                Next
+                Forms.Form1.Show()
+                Forms.Form1.Radio_Practice.Checked = True
+                Forms.Form1.Radio_Fita_Indoor.Checked = True
+            End Sub)
+        Shown(Function() Forms.Form1)
+    End Sub
+
+    ''' <summary>Opens the shooting timer from the setup menu, with its timers shortened.</summary>
+    Public Sub OpenTimer()
+        Run(Sub() Forms.Form1.SETUP.PerformClick())
+        Shown(Function() Forms.Form4)
+        Run(Sub() Fast(Forms.Form4))
+    End Sub
+
+    ''' <summary>The level that the program last gave the wave-out device.</summary>
+    Public Function Level() As UInteger
+        Dim value As UInteger
+        Module1.waveOutGetVolume(0, value)
+        Return value
+    End Function
+
+    ''' <summary>Runs this assembly as a process of its own (see Child) and returns what it printed.</summary>
+    Public Function RunChild(ByVal ParamArray args As String()) As String
+        Dim info As New ProcessStartInfo("mono", """" & GetType(Ui).Assembly.Location & """ " & String.Join(" ", args)) With {
+            .UseShellExecute = False, .RedirectStandardOutput = True}
+        Using child = Process.Start(info)
+            Dim output = child.StandardOutput.ReadToEnd()
+            Assert.True(child.WaitForExit(60000), "the program did not end")
+            Assert.Equal(0, child.ExitCode)
+            Return output
+        End Using
+    End Function
+End Module
