@@ -20,6 +20,7 @@ Public Module Child
                            Forms.Form1.Greeting_Textbox.Text = args(1)
                            Forms.Form1.Save_Greetings.PerformClick()
                        End Sub)
+                Console.WriteLine("saved")
                 Environment.Exit(0)
             Case "exit"
                 ' The wave-out level that the machine had before the program started.
@@ -40,6 +41,7 @@ Public Module Child
                 Ui.Answer("Yes")
         End Select
         Thread.Sleep(30000)
+        Console.WriteLine("still running")
         Environment.Exit(1)
     End Sub
 End Module

@@ -1,27 +1,39 @@
 ''' <summary>Jobs that start or end the whole program, each in a process of its own.</summary>
 Public Class ProcessTests
+    ''' <summary>
+    ''' Starts the program afresh: ends, arrows, online seconds, time per end, buzzer and voice
+    ''' levels, greetings 2 and 3.
+    ''' </summary>
+    Private Shared Function Report() As String()
+        Return Ui.RunChild("start").Split(ControlChars.Lf)(0).Trim().Split(" "c)
+    End Function
+
     <Fact>
     Public Sub J1_StartOpensSetupMenuWithFitaIndoorValues()
-        Dim shown = Ui.RunChild("start").Trim().Split(" "c)
+        Dim shown = Report()
         Assert.Equal({"20", "3", "20", "120"}, shown.Take(4))
     End Sub
 
     <Fact>
     Public Sub J11_EscapeYesEndsTheProgram()
-        Assert.Contains("Timer Terminate Warning: Do you want to end the timer program?", Ui.RunChild("escape"))
+        Dim output = Ui.RunChild("escape")
+        Assert.Contains("Timer Terminate Warning: Do you want to end the timer program?", output)
+        Assert.DoesNotContain("still running", output)
     End Sub
 
     <Fact>
     Public Sub J12_ExitRestoresWaveOutLevelAndSavesVolumeLevels()
-        Assert.Contains("level 12345678", Ui.RunChild("exit"))
-        Dim shown = Ui.RunChild("start").Trim().Split(" "c)
+        Dim output = Ui.RunChild("exit")
+        Assert.Contains("level 12345678", output)
+        Assert.DoesNotContain("still running", output)
+        Dim shown = Report()
         Assert.Equal({"3", "5"}, shown.Skip(4).Take(2))
     End Sub
 
     <Fact>
     Public Sub SavedGreetingIsThereAfterRestartAndLeavesTheOthers()
-        Ui.RunChild("save", "WELCOME")
-        Dim shown = Ui.RunChild("start").Trim().Split(" "c)
+        Assert.StartsWith("saved", Ui.RunChild("save", "WELCOME"))
+        Dim shown = Report()
         Assert.Equal({"Greeting", "2", "WELCOME"}, shown.Skip(6))
     End Sub
 End Class

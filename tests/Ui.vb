@@ -10,6 +10,7 @@ Imports System.Threading
 Public Module Ui
     Private Setup As Form
     Private Parked As Control
+    Private Posted As IAsyncResult
 
     Public Sub Start()
         If Setup IsNot Nothing Then Return
@@ -48,7 +49,7 @@ Public Module Ui
 
     ''' <summary>Starts a step that waits on a message box or dialog, without waiting for it.</summary>
     Public Sub Post(ByVal stepToRun As Action)
-        Parked.BeginInvoke(stepToRun)
+        Posted = Parked.BeginInvoke(stepToRun)
     End Sub
 
     ''' <summary>Waits until a condition, checked on the program's thread, holds.</summary>
@@ -67,20 +68,34 @@ Public Module Ui
 
     ''' <summary>Waits for a message box and returns its caption and text as "caption: text".</summary>
     Public Function Question() As String
-        WaitFor(Function() Box() IsNot Nothing AndAlso Box().Visible)
-        Return Run(Function() Box().Text & ": " & CStr(Box().GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(Box())))
+        Dim box = OpenBox()
+        Return Run(Function() box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
     End Function
 
-    ''' <summary>Presses a button of the open message box and returns what the box asked.</summary>
+    ''' <summary>
+    ''' Presses a button of the open message box, waits until the step that raised it has gone on
+    ''' to its end and returns what the box asked.
+    ''' </summary>
     Public Function Answer(ByVal button As String) As String
         Dim asked = Question()
-        Post(Sub() Box().Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick())
-        WaitFor(Function() Box() Is Nothing)
+        Dim box = OpenBox()
+        Dim raisedBy = Posted
+        Parked.BeginInvoke(New Action(Sub() box.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()))
+        Dim deadline = DateTime.Now.AddSeconds(30)
+        Do Until raisedBy.IsCompleted
+            If DateTime.Now > deadline Then Throw New TimeoutException("the step did not end")
+            Thread.Sleep(10)
+        Loop
         Return asked
     End Function
 
-    Private Function Box() As Form
-        Return Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm")
+    Private Function OpenBox() As Form
+        Dim box As Form = Nothing
+        WaitFor(Function()
+                    box = Application.OpenForms.Cast(Of Form)().FirstOrDefault(Function(f) f.GetType().Name = "MessageBoxForm" AndAlso f.Visible)
+                    Return box IsNot Nothing
+                End Function)
+        Return box
     End Function
 
     ''' <summary>Presses a key on a form: dialog keys such as Escape first, then the form's KeyDown.</summary>
@@ -126,15 +141,19 @@ Public Module Ui
         Return value
     End Function
 
-    ''' <summary>Runs this assembly as a process of its own (see Child) and returns what it printed.</summary>
+    ''' <summary>
+    ''' Runs this assembly as a process of its own (see Child) and returns what it printed, then
+    ''' what it printed as errors. The exit code is not read: when the program ends, Mono may fail
+    ''' in a finalizer after the program's last step.
+    ''' </summary>
     Public Function RunChild(ByVal ParamArray args As String()) As String
         Dim info As New ProcessStartInfo("mono", """" & GetType(Ui).Assembly.Location & """ " & String.Join(" ", args)) With {
-            .UseShellExecute = False, .RedirectStandardOutput = True}
+            .UseShellExecute = False, .RedirectStandardOutput = True, .RedirectStandardError = True}
         Using child = Process.Start(info)
+            Dim errors = child.StandardError.ReadToEndAsync()
             Dim output = child.StandardOutput.ReadToEnd()
             Assert.True(child.WaitForExit(60000), "the program did not end")
-            Assert.Equal(0, child.ExitCode)
-            Return output
+            Return output & ControlChars.Lf & errors.Result
         End Using
     End Function
 End Module
