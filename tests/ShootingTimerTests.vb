@@ -1,16 +1,5 @@
 ''' <summary>The shooting timer (Form4): walk-up and shooting counts, lines, ends and end times.</summary>
 Public Class ShootingTimerTests
-    ''' <summary>Records each text that a label of the shooting timer shows, with spaces folded.</summary>
-    Private Shared Function Record(ByVal label As Func(Of Label), Optional ByVal withColor As Boolean = False) As List(Of String)
-        Dim seen As New List(Of String)
-        Dim handler As EventHandler = Sub(sender, e)
-                                          Dim text = String.Join(" ", label().Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries))
-                                          seen.Add(If(withColor, text & "@" & Forms.Form4.BackColor.Name, text))
-                                      End Sub
-        Ui.Run(Sub() AddHandler label().TextChanged, handler)
-        Return seen
-    End Function
-
     ''' <summary>Presses S and waits until the end is over and its next line or FINISHED is shown.</summary>
     Private Shared Sub ShootEnd()
         Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.S))
@@ -35,7 +24,7 @@ Public Class ShootingTimerTests
     <Fact>
     Public Sub J7_SStartsTheWalkUpThenTheShootingCountForEachLineOfTheEnd()
         Ui.Home()
-        Dim shown = Record(Function() Forms.Form4.Shooting_Time_Display, True)
+        Dim shown = Ui.Record(Function() Forms.Form4.Shooting_Time_Display, Function() Forms.Form4)
         Ui.OpenTimer()
         Assert.Equal("LINE- A PRACTICE- 1", LineAndEnd())
         ShootEnd()
@@ -71,7 +60,7 @@ Public Class ShootingTimerTests
                    form.ComboBox_Alternate.SelectedItem = alternate
                    form.ComboBox_AB12.SelectedItem = designators
                End Sub)
-        Dim lines = Record(Function() Forms.Form4.Line_End_Label)
+        Dim lines = Ui.Record(Function() Forms.Form4.Line_End_Label)
         Ui.OpenTimer()
         JumpThroughEnd(If(singleLine = "YES", 1, 2))
         JumpThroughEnd(If(singleLine = "YES", 1, 2))
@@ -87,7 +76,7 @@ Public Class ShootingTimerTests
                    Forms.Form1.ComboBox_Ends.SelectedItem = "2"
                    Forms.Form1.ComboBox_Practice.SelectedItem = "1"
                End Sub)
-        Dim lines = Record(Function() Forms.Form4.Line_End_Label)
+        Dim lines = Ui.Record(Function() Forms.Form4.Line_End_Label)
         Ui.OpenTimer()
         For practiceAndScoringEnds = 1 To 3
             JumpThroughEnd(2)

@@ -66,6 +66,11 @@ Public Module Ui
         WaitFor(Function() target().Visible AndAlso Form.ActiveForm Is target())
     End Sub
 
+    ''' <summary>Whether the last step that Post started has returned.</summary>
+    Public Function PostedStepEnded() As Boolean
+        Return Posted.IsCompleted
+    End Function
+
     ''' <summary>Waits for a message box and returns its caption and text as "caption: text".</summary>
     Public Function Question() As String
         Dim box = OpenBox()
@@ -132,6 +137,30 @@ Public Module Ui
         Run(Sub() Forms.Form1.SETUP.PerformClick())
         Shown(Function() Forms.Form4)
         Run(Sub() Fast(Forms.Form4))
+    End Sub
+
+    ''' <summary>
+    ''' Records each text that a control shows, with spaces folded and, where a form is named,
+    ''' "@" and the form's colour at that moment.
+    ''' </summary>
+    Public Function Record(ByVal control As Func(Of Control), Optional ByVal colourOf As Func(Of Form) = Nothing) As List(Of String)
+        Dim seen As New List(Of String)
+        Dim handler As EventHandler = Sub(sender, e)
+                                          Dim text = String.Join(" ", control().Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries))
+                                          seen.Add(If(colourOf Is Nothing, text, text & "@" & colourOf().BackColor.Name))
+                                      End Sub
+        Run(Sub() AddHandler control().TextChanged, handler)
+        Return seen
+    End Function
+
+    ''' <summary>
+    ''' Sets this process's clock to about noon, whatever the hour here, so that some of the start
+    ''' times on offer (7:00 AM to 11:45 PM) lie ahead and some behind.
+    ''' </summary>
+    Public Sub Midday()
+        Dim hoursAhead = 12 - DateTime.UtcNow.Hour
+        Environment.SetEnvironmentVariable("TZ", "Etc/GMT" & If(hoursAhead > 0, "-", "+") & Math.Abs(hoursAhead))
+        TimeZoneInfo.ClearCachedData()
     End Sub
 
     ''' <summary>The level that the program last gave the wave-out device.</summary>
