@@ -38,17 +38,8 @@ Public Class CountdownTests
     Public Sub CountdownVoiceCuesPlayAtSixtyFortyFiveThirtyFifteenTenAndFiveMinutes()
         Ui.Home()
         StartCountdown()
-        Dim cues As New List(Of String)
-        Dim last As String = ""
-        Dim handler As EventHandler = Sub(sender, e)
-                                          If Buzzer_Collection.Contains("C5") Then cues.Add(last)
-                                          Buzzer_Collection.Clear()
-                                          last = Forms.Form3.TimeTillShootDisplay.Text
-                                      End Sub
-        Ui.Run(Sub()
-                   AddHandler Forms.Form3.TimeTillShootDisplay.TextChanged, handler
-                   Ui.Fast(Forms.Form3)
-               End Sub)
+        Dim cues = Ui.RecordCues(Function() Forms.Form3.TimeTillShootDisplay, "C5")
+        Ui.Run(Sub() Ui.Fast(Forms.Form3))
         ' The clock is moved on to a moment before each cue.
         For Each minutes In {60, 45, 30, 15, 10, 5}
             Dim count = cues.Count

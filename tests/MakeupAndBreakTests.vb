@@ -56,18 +56,8 @@ Public Class MakeupAndBreakTests
     <Fact>
     Public Sub BreakVoiceCuesPlayTenSecondsBeforeFifteenTenFiveAndTwoMinutes()
         OpenBreak("20")
-        Dim cues As New List(Of String)
-        Dim last As String = ""
-        Dim handler As EventHandler = Sub(sender, e)
-                                          If Buzzer_Collection.Contains("B2") Then cues.Add(last)
-                                          Buzzer_Collection.Clear()
-                                          last = Forms.Form5.Big_Break_Time_Display.Text
-                                      End Sub
-        Ui.Run(Sub()
-                   AddHandler Forms.Form5.Big_Break_Time_Display.TextChanged, handler
-                   Buzzer_Collection.Clear()
-                   Ui.Press(Forms.Form5, Keys.S)
-               End Sub)
+        Dim cues = Ui.RecordCues(Function() Forms.Form5.Big_Break_Time_Display, "B2")
+        Ui.Run(Sub() Ui.Press(Forms.Form5, Keys.S))
         Ui.Shown(Function() Forms.Form4)
         Assert.Equal({"15:10", "10:10", "05:10", "02:10"}, cues)
     End Sub

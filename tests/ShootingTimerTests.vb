@@ -7,8 +7,11 @@ Public Class ShootingTimerTests
     End Sub
 
     ''' <summary>Presses S, then N as soon as each line of the end offers it.</summary>
-    Private Shared Sub JumpThroughEnd(ByVal lines As Integer)
-        Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.S))
+    Private Shared Sub JumpThroughEnd(ByVal lines As Integer, Optional ByVal beforeStart As Action = Nothing)
+        Ui.Run(Sub()
+                   If beforeStart IsNot Nothing Then beforeStart()
+                   Ui.Press(Forms.Form4, Keys.S)
+               End Sub)
         For line = 1 To lines
             Ui.WaitFor(Function() Forms.Form4.Button1.Enabled)
             Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.N))
@@ -120,22 +123,16 @@ Public Class ShootingTimerTests
         Ui.Home()
         Ui.OpenTimer()
         JumpThroughEnd(2)
-        ' The first end took 300 s with a 60 s break in it; the second took 200 s.
+        ' The first end took 300 s with a 60 s break in it; the second took 200 s. The earlier
+        ' tests' ends are cleared, as at a fresh start of the program.
         Dim labels As New List(Of String)
         For Each took In {300, 200}
             Dim endTook = took
-            labels.Add(Ui.Run(Function()
-                                  If endTook = 300 Then Duration_Time_Average_Cumulative = 0
+            JumpThroughEnd(2, Sub()
+                                  If endTook = 300 Then Duration_Time_Average_Cumulative = 0 : Duration_Break_Start = 1000 : Duration_Break_End = 1060
                                   Duration_Start = CInt(Microsoft.VisualBasic.Timer) - endTook
-                                  If endTook = 300 Then Duration_Break_Start = 1000 : Duration_Break_End = 1060
-                                  Ui.Press(Forms.Form4, Keys.S)
-                                  Return Forms.Form4.Duration_Label.Text
-                              End Function))
-            Ui.WaitFor(Function() Forms.Form4.Button1.Enabled)
-            Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.N))
-            Ui.WaitFor(Function() Forms.Form4.Button1.Enabled)
-            Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.N))
-            Ui.WaitFor(Function() Forms.Form4.Return_to_Menu.Visible AndAlso Not Forms.Form4.AorB_Timer.Enabled)
+                              End Sub)
+            labels.Add(Ui.Run(Function() Forms.Form4.Duration_Label.Text))
         Next
         Assert.Equal({"PREVIOUS END TIME: 04:00 / AVERAGE END TIME: 04:00", "PREVIOUS END TIME: 03:20 / AVERAGE END TIME: 03:40"}, labels)
     End Sub

@@ -154,6 +154,25 @@ Public Module Ui
     End Function
 
     ''' <summary>
+    ''' Records the text that a count showed on each tick where a voice announcement with the given
+    ''' key was among those loaded to play, as that tick's text changes to the next.
+    ''' </summary>
+    Public Function RecordCues(ByVal count As Func(Of Control), ByVal key As String) As List(Of String)
+        Dim cues As New List(Of String)
+        Dim last As String = ""
+        Dim handler As EventHandler = Sub(sender, e)
+                                          If Buzzer_Collection.Contains(key) Then cues.Add(last)
+                                          Buzzer_Collection.Clear()
+                                          last = count().Text
+                                      End Sub
+        Run(Sub()
+                Buzzer_Collection.Clear()
+                AddHandler count().TextChanged, handler
+            End Sub)
+        Return cues
+    End Function
+
+    ''' <summary>
     ''' Sets this process's clock to about noon, whatever the hour here, so that some of the start
     ''' times on offer (7:00 AM to 11:45 PM) lie ahead and some behind.
     ''' </summary>
