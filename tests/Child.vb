@@ -10,7 +10,7 @@ Public Module Child
             Case "start"
                 ' What the program shows after its own start, from its saved settings.
                 Ui.Start()
-                Console.WriteLine(Ui.Run(Function() String.Join(" ", TotalEnds, ArrowsPerEnd, OnlineTime, TimePerEnd,
+                Console.WriteLine(Ui.Run(Function() String.Join("|", Form.ActiveForm.Text, TotalEnds, ArrowsPerEnd, OnlineTime, TimePerEnd,
                     Forms.Form1.Combobox_Beeps.Text, Forms.Form1.ComboBox_Voice.Text, Settings.Greeting2, Settings.Greeting3)))
                 Environment.Exit(0)
             Case "save"
