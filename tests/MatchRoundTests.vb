@@ -9,7 +9,7 @@ Public Class MatchRoundTests
     <Fact>
     Public Sub J10_ArchersAlternateThreeArrowsEachThenFinished()
         OpenMatch()
-        Dim first = Ui.Run(Function() String.Join(" ", Forms.Match_Round.Archer_Arrow_Label.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)))
+        Dim first = Ui.Run(Function() Ui.Fold(Forms.Match_Round.Archer_Arrow_Label.Text))
         Dim shooters = Ui.Record(Function() Forms.Match_Round.Archer_Arrow_Label)
         Dim shown = Ui.Record(Function() Forms.Match_Round.Shooting_Time_Display1)
         Ui.Run(Sub() Ui.Fast(Forms.Match_Round))
@@ -24,7 +24,7 @@ Public Class MatchRoundTests
         Assert.Equal("FINISHED", shown.Last())
         Ui.Run(Sub() Ui.Press(Forms.Match_Round, Keys.C))
         Assert.Equal("0:10 ARCHER 1 ARROW 1 True", Ui.Run(Function() Forms.Match_Round.Shooting_Time_Display1.Text & " " &
-            String.Join(" ", Forms.Match_Round.Archer_Arrow_Label.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)) & " " & Forms.Match_Round.Start_Timer.Visible))
+            Ui.Fold(Forms.Match_Round.Archer_Arrow_Label.Text) & " " & Forms.Match_Round.Start_Timer.Visible))
         Ui.Run(Sub() Forms.Match_Round.Return_to_Menu.PerformClick())
         Ui.Shown(Function() Forms.Form1)
     End Sub
@@ -50,6 +50,6 @@ Public Class MatchRoundTests
         Ui.Post(Sub() Ui.Press(Forms.Match_Round, Keys.R))
         Assert.Equal("Line Restart Warning: Confirm Line Restart", Ui.Answer("Yes"))
         Assert.Equal("False 0:10 ARCHER 1 ARROW 1 True", Ui.Run(Function() Forms.Match_Round.Match_Shooting_Timer.Enabled & " " & Forms.Match_Round.Shooting_Time_Display1.Text & " " &
-            String.Join(" ", Forms.Match_Round.Archer_Arrow_Label.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)) & " " & Forms.Match_Round.Start_Timer.Visible))
+            Ui.Fold(Forms.Match_Round.Archer_Arrow_Label.Text) & " " & Forms.Match_Round.Start_Timer.Visible))
     End Sub
 End Class

@@ -21,7 +21,7 @@ Public Class ShootingTimerTests
 
     ''' <summary>The label above the count, with spaces folded.</summary>
     Private Shared Function LineAndEnd() As String
-        Return Ui.Run(Function() String.Join(" ", Forms.Form4.Line_End_Label.Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries)))
+        Return Ui.Run(Function() Ui.Fold(Forms.Form4.Line_End_Label.Text))
     End Function
 
     <Fact>

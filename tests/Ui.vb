@@ -139,6 +139,11 @@ Public Module Ui
         Run(Sub() Fast(Forms.Form4))
     End Sub
 
+    ''' <summary>A text with each run of spaces folded into one.</summary>
+    Public Function Fold(ByVal text As String) As String
+        Return String.Join(" ", text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries))
+    End Function
+
     ''' <summary>
     ''' Records each text that a control shows, with spaces folded and, where a form is named,
     ''' "@" and the form's colour at that moment.
@@ -146,7 +151,7 @@ Public Module Ui
     Public Function Record(ByVal control As Func(Of Control), Optional ByVal colourOf As Func(Of Form) = Nothing) As List(Of String)
         Dim seen As New List(Of String)
         Dim handler As EventHandler = Sub(sender, e)
-                                          Dim text = String.Join(" ", control().Text.Split(New Char() {" "c}, StringSplitOptions.RemoveEmptyEntries))
+                                          Dim text = Fold(control().Text)
                                           seen.Add(If(colourOf Is Nothing, text, text & "@" & colourOf().BackColor.Name))
                                       End Sub
         Run(Sub() AddHandler control().TextChanged, handler)
