@@ -14,14 +14,14 @@ if [ "${1:-}" = --desktop ]; then
   sleep 1
 fi
 export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$PWD/stubs/asound.conf"
-if [ "${1:-}" = test ]; then
-  dotnet build tests
-  gcc -shared -fPIC -o tests/bin/Debug/net48/libwinmm.so stubs/winmm.c
+project=src
+[ "${1:-}" = test ] && project=tests
+dotnet build "$project"
+gcc -shared -fPIC -o "$project/bin/Debug/net48/libwinmm.so" stubs/winmm.c
+if [ "$project" = tests ]; then
   # The tests keep the settings that they save in a folder of their own.
   settings=$(mktemp -d)
   XDG_CONFIG_HOME="$settings" XDG_DATA_HOME="$settings" dotnet test tests --no-build
 else
-  dotnet build src
-  gcc -shared -fPIC -o src/bin/Debug/net48/libwinmm.so stubs/winmm.c
   mono src/bin/Debug/net48/LowResTimer11.exe
 fi

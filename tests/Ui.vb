@@ -73,8 +73,7 @@ Public Module Ui
 
     ''' <summary>Waits for a message box and returns its caption and text as "caption: text".</summary>
     Public Function Question() As String
-        Dim box = OpenBox()
-        Return Run(Function() box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
+        Return Asked(OpenBox())
     End Function
 
     ''' <summary>
@@ -82,16 +81,16 @@ Public Module Ui
     ''' to its end and returns what the box asked.
     ''' </summary>
     Public Function Answer(ByVal button As String) As String
-        Dim asked = Question()
         Dim box = OpenBox()
+        Dim question = Asked(box)
         Dim raisedBy = Posted
         Parked.BeginInvoke(New Action(Sub() box.Controls.OfType(Of Button)().First(Function(b) b.Text = button).PerformClick()))
-        Dim deadline = DateTime.Now.AddSeconds(30)
-        Do Until raisedBy.IsCompleted
-            If DateTime.Now > deadline Then Throw New TimeoutException("the step did not end")
-            Thread.Sleep(10)
-        Loop
-        Return asked
+        WaitFor(Function() raisedBy.IsCompleted)
+        Return question
+    End Function
+
+    Private Function Asked(ByVal box As Form) As String
+        Return Run(Function() box.Text & ": " & CStr(box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(box)))
     End Function
 
     Private Function OpenBox() As Form
