@@ -1,8 +1,8 @@
 #!/usr/bin/env bash
 # Builds Low Res Timer 11 and starts it under Mono (bash run.sh), or builds it and runs its
 # tests (bash run.sh test), on the stand-ins of stubs/: the Windows mixer (libwinmm.so, built
-# beside the program), the sound card (ALSA's null device) and, where no display is given,
-# a desktop (Xvfb with the openbox window manager).
+# beside the program), the sound card (ALSA's null device), the "Archery Timer" font
+# (fonts.conf) and, where no display is given, a desktop (Xvfb with the openbox window manager).
 set -e
 cd "$(dirname "$0")"
 if [ -z "${DISPLAY:-}" ]; then
@@ -14,6 +14,9 @@ if [ "${1:-}" = --desktop ]; then
   sleep 1
 fi
 export ALSA_CONFIG_PATH="/usr/share/alsa/alsa.conf:$PWD/stubs/asound.conf"
+export FONTCONFIG_FILE="$PWD/stubs/fonts.conf"
+# Mono's X input method can crash in Xutf8LookupString on a key press; typing works without it.
+export MONO_WINFORMS_XIM_STYLE=disabled
 project=src
 [ "${1:-}" = test ] && project=tests
 dotnet build "$project"
