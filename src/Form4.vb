@@ -125,7 +125,7 @@ Public Class Form4
         If TotalEnds + 1 = Current_End Or Practice_Ends_Left > 0 Then
             GoTo Early_Exit_Reset
         Else
-            MsgBox_Exit = MsgBox("You are returning to the SetUp screen before the last end has been shot" + vbCrLf & vbLf + "YES - to keep the current End and Line number in the SetUp screen" + vbCrLf & vbLf + "NO - to reset the End and Line to the beginning", MsgBoxStyle.YesNoCancel, "Early Exit from Timer")
+            MsgBox_Exit = MessageBox.Show(Me, "You are returning to the SetUp screen before the last end has been shot" + vbCrLf & vbLf + "YES - to keep the current End and Line number in the SetUp screen" + vbCrLf & vbLf + "NO - to reset the End and Line to the beginning", "Early Exit from Timer", MessageBoxButtons.YesNoCancel)
 
             If MsgBox_Exit = MsgBoxResult.Cancel Then
                 Exit Sub
@@ -211,9 +211,10 @@ Early_Exit_Reset:
             Exit Sub
         End If
 
-        Restart_Constant = MsgBox("Confirm Line Restart", MsgBoxStyle.YesNo, "Line Restart Warning")
+        Restart_Constant = MessageBox.Show(Me, "Confirm Line Restart", "Line Restart Warning", MessageBoxButtons.YesNo)
+        Me.Focus()
 
-        ' 6 is MsgBoxResult.Yes.
+        ' 6 is DialogResult.Yes.
         If Restart_Constant = 6 Then
             Yes_Restart_Line()
         Else
@@ -729,7 +730,8 @@ Early_Exit_Reset:
 
     Private Sub Cancel_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Cancel_Button.Click
 
-        EscapeHandler = MsgBox("Do you want to end the timer program?", MsgBoxStyle.YesNo, "Timer Terminate Warning")
+        EscapeHandler = MessageBox.Show(Me, "Do you want to end the timer program?", "Timer Terminate Warning", MessageBoxButtons.YesNo)
+        Me.Focus()
 
         ' 6 is Yes. End stops the application at once without running Dispose or Finalize.
         If EscapeHandler = 6 Then

@@ -89,7 +89,8 @@ Public Class Match_Round
 
     Public Sub Restart_Line_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Restart_Line.Click
 
-        Restart_Constant = MsgBox("Confirm Line Restart", MsgBoxStyle.YesNo, "Line Restart Warning")
+        Restart_Constant = MessageBox.Show(Me, "Confirm Line Restart", "Line Restart Warning", MessageBoxButtons.YesNo)
+        Me.Focus()
         If (Restart_Constant = vbYes) Then
             Yes_Restart_Line()
         Else

@@ -82,18 +82,22 @@ Public Class CountdownTests
 
     <Fact>
     Public Sub EscapeAsksOnEachTimerScreenAndNoKeepsItRunning()
-        Dim escape = Sub(screen As Func(Of Form))
+        Dim escape = Function(screen As Func(Of Form))
                          Ui.Post(Sub() Ui.Press(screen(), Keys.Escape))
                          Assert.Equal("Timer Terminate Warning: Do you want to end the timer program?", Ui.Answer("No"))
                          Assert.True(Ui.Run(Function() screen().Visible))
-                     End Sub
+                         Return Ui.Run(Function() screen().ContainsFocus)
+                     End Function
         Ui.Home()
         StartCountdown()
         escape(Function() Forms.Form3)
         Assert.True(Ui.Run(Function() Forms.Form3.TTS_Countdown_Timer.Enabled))
         Ui.Home()
-        Ui.OpenTimer()
-        escape(Function() Forms.Form4)
+        Ui.Run(Sub() Forms.Form1.SETUP.PerformClick())
+        Ui.Shown(Function() Forms.Form4)
+        ' With its count running, the shooting timer takes the focus back for its keys.
+        Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.S))
+        Assert.True(escape(Function() Forms.Form4))
         MakeupAndBreakTests.OpenBreak("05")
         escape(Function() Forms.Form5)
         Ui.Home()

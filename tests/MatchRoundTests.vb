@@ -48,6 +48,9 @@ Public Class MatchRoundTests
                              End Function)
         Assert.Equal("True False False UN-PAUSE (P) True", running)
         Ui.Post(Sub() Ui.Press(Forms.Match_Round, Keys.R))
+        Ui.Answer("No")
+        Assert.Equal("True True", Ui.Run(Function() Forms.Match_Round.Match_Shooting_Timer.Enabled & " " & Forms.Match_Round.ContainsFocus))
+        Ui.Post(Sub() Ui.Press(Forms.Match_Round, Keys.R))
         Assert.Equal("Line Restart Warning: Confirm Line Restart", Ui.Answer("Yes"))
         Assert.Equal("False 0:10 ARCHER 1 ARROW 1 True", Ui.Run(Function() Forms.Match_Round.Match_Shooting_Timer.Enabled & " " & Forms.Match_Round.Shooting_Time_Display1.Text & " " &
             Ui.Fold(Forms.Match_Round.Archer_Arrow_Label.Text) & " " & Forms.Match_Round.Start_Timer.Visible))

@@ -111,7 +111,8 @@ Public Class ShootingTimerTests
         Ui.WaitFor(Function() Forms.Form4.Online_Timer.Enabled AndAlso Forms.Form4.Line_End_Label.Text.StartsWith("LINE- B"))
         Ui.Post(Sub() Ui.Press(Forms.Form4, Keys.R))
         Assert.Equal("Line Restart Warning: Confirm Line Restart", Ui.Answer("No"))
-        Assert.True(Ui.Run(Function() Forms.Form4.Online_Timer.Enabled))
+        ' The keys reach the timer again only if it holds the focus.
+        Assert.Equal("True True", Ui.Run(Function() Forms.Form4.Online_Timer.Enabled & " " & Forms.Form4.ContainsFocus))
         Ui.Post(Sub() Ui.Press(Forms.Form4, Keys.R))
         Ui.Answer("Yes")
         Assert.Equal("False False 0:20 True LINE- B PRACTICE- 1", Ui.Run(Function() String.Join(" ", Forms.Form4.Online_Timer.Enabled, Forms.Form4.Shooting_Timer.Enabled,
