@@ -73,6 +73,7 @@ Public Class Form4
         Duration_First_End_Flag = True
         Duration_Time_Average = 0
         Duration_Time_Average_EndCount = 0
+        Duration_Time_Average_Cumulative = 0
 
         'Initialize A_B List containing AorB_Keys
         A_B.Clear()
@@ -259,6 +260,8 @@ Early_Exit_Reset:
 
         If Practice_Ends_Flag = "YES" Then
             Practice_Ends_Left = Practice_Ends
+        Else
+            Practice_Ends_Left = 0
         End If
 
         'Determine initial Shooting End count for starting Timer

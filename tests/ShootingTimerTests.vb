@@ -124,13 +124,12 @@ Public Class ShootingTimerTests
         Ui.Home()
         Ui.OpenTimer()
         JumpThroughEnd(2)
-        ' The first end took 300 s with a 60 s break in it; the second took 200 s. The earlier
-        ' tests' ends are cleared, as at a fresh start of the program.
+        ' The first end took 300 s with a 60 s break in it; the second took 200 s.
         Dim labels As New List(Of String)
         For Each took In {300, 200}
             Dim endTook = took
             JumpThroughEnd(2, Sub()
-                                  If endTook = 300 Then Duration_Time_Average_Cumulative = 0 : Duration_Break_Start = 1000 : Duration_Break_End = 1060
+                                  If endTook = 300 Then Duration_Break_Start = 1000 : Duration_Break_End = 1060
                                   Duration_Start = CInt(Microsoft.VisualBasic.Timer) - endTook
                               End Sub)
             labels.Add(Ui.Run(Function() Forms.Form4.Duration_Label.Text))
@@ -139,23 +138,32 @@ Public Class ShootingTimerTests
     End Sub
 
     <Fact>
-    Public Sub ExitBeforeTheLastEndAsksWhetherToKeepTheCurrentEnd()
+    Public Sub ExitInPracticeResetsAndExitBeforeTheLastEndAsksWhetherToKeepTheCurrentEnd()
         Ui.Home()
+        Ui.OpenTimer()
+        Ui.Post(Sub() Forms.Form4.Return_to_Menu.PerformClick())
+        Ui.Shown(Function() Forms.Form1)
+        ' Practice left unshot there is not carried into a shoot without practice ends.
         Ui.Run(Sub()
                    Forms.Form1.ComboBox_Practice_YN.SelectedItem = "NO"
-                   Forms.Form1.ComboBox_Ends.SelectedItem = "3"
+                   Forms.Form1.ComboBox_Ends.SelectedItem = "5"
                End Sub)
         Ui.OpenTimer()
         JumpThroughEnd(2)
+        JumpThroughEnd(2, Sub() Duration_Start = CInt(Microsoft.VisualBasic.Timer) - 300)
         Ui.Post(Sub() Forms.Form4.Return_to_Menu.PerformClick())
         Assert.StartsWith("Early Exit from Timer: You are returning to the SetUp screen before the last end", Ui.Answer("Cancel"))
         Assert.True(Ui.Run(Function() Forms.Form4.Visible))
         Ui.Post(Sub() Forms.Form4.Return_to_Menu.PerformClick())
         Ui.Answer("Yes")
         Ui.Shown(Function() Forms.Form1)
-        Assert.Equal("2 2 True False", Ui.Run(Function() String.Join(" ", Starting_End, Forms.Form1.ComboBox_Starting_End.Text, Early_Timer_Exit, Forms.Form1.ComboBox_Practice_YN.Enabled)))
+        Assert.Equal("3 3 True False", Ui.Run(Function() String.Join(" ", Starting_End, Forms.Form1.ComboBox_Starting_End.Text, Early_Timer_Exit, Forms.Form1.ComboBox_Practice_YN.Enabled)))
         Ui.OpenTimer()
-        Assert.Equal("LINE- B END- 2", LineAndEnd())
+        Assert.Equal("LINE- A END- 3", LineAndEnd())
+        ' The average end time counts only the ends shot since the timer opened again.
+        JumpThroughEnd(2)
+        JumpThroughEnd(2, Sub() Duration_Start = CInt(Microsoft.VisualBasic.Timer) - 200)
+        Assert.Equal("PREVIOUS END TIME: 03:20 / AVERAGE END TIME: 03:20", Ui.Run(Function() Forms.Form4.Duration_Label.Text))
         Ui.Post(Sub() Forms.Form4.Return_to_Menu.PerformClick())
         Ui.Answer("No")
         Ui.Shown(Function() Forms.Form1)
