@@ -139,6 +139,8 @@ Public Class ShootingTimerTests
 
     <Fact>
     Public Sub ExitInPracticeResetsAndExitBeforeTheLastEndAsksWhetherToKeepTheCurrentEnd()
+        ' The starting end that the setup menu is given back, and whether it may turn practice on.
+        Dim setupEnd = Function() Ui.Run(Function() String.Join(" ", Starting_End, Forms.Form1.ComboBox_Starting_End.Text, Early_Timer_Exit, Forms.Form1.ComboBox_Practice_YN.Enabled))
         Ui.Home()
         Ui.OpenTimer()
         Ui.Post(Sub() Forms.Form4.Return_to_Menu.PerformClick())
@@ -157,7 +159,7 @@ Public Class ShootingTimerTests
         Ui.Post(Sub() Forms.Form4.Return_to_Menu.PerformClick())
         Ui.Answer("Yes")
         Ui.Shown(Function() Forms.Form1)
-        Assert.Equal("3 3 True False", Ui.Run(Function() String.Join(" ", Starting_End, Forms.Form1.ComboBox_Starting_End.Text, Early_Timer_Exit, Forms.Form1.ComboBox_Practice_YN.Enabled)))
+        Assert.Equal("3 3 True False", setupEnd())
         Ui.OpenTimer()
         Assert.Equal("LINE- A END- 3", LineAndEnd())
         ' The average end time counts only the ends shot since the timer opened again.
@@ -167,6 +169,6 @@ Public Class ShootingTimerTests
         Ui.Post(Sub() Forms.Form4.Return_to_Menu.PerformClick())
         Ui.Answer("No")
         Ui.Shown(Function() Forms.Form1)
-        Assert.Equal("1 1 False True", Ui.Run(Function() String.Join(" ", Starting_End, Forms.Form1.ComboBox_Starting_End.Text, Early_Timer_Exit, Forms.Form1.ComboBox_Practice_YN.Enabled)))
+        Assert.Equal("1 1 False True", setupEnd())
     End Sub
 End Class
