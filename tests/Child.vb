@@ -27,11 +27,7 @@ Public Module Child
                 Module1.waveOutSetVolume(0, &H12345678UI)
                 AddHandler AppDomain.CurrentDomain.ProcessExit, Sub() Console.WriteLine("level " & Hex(Ui.Level()))
                 Ui.Start()
-                Ui.Run(Sub()
-                           Forms.Form1.Combobox_Beeps.SelectedIndex = 3
-                           Forms.Form1.ComboBox_Voice.SelectedIndex = 5
-                           Forms.Form1.Volume_Test_Button.PerformClick()
-                       End Sub)
+                Ui.TestVolumeLevels(3, 5)
                 Ui.Post(Sub() Forms.Form1.Stop_Timer_Button.PerformClick())
             Case "escape"
                 Ui.Start()

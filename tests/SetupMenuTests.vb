@@ -103,11 +103,7 @@ Public Class SetupMenuTests
     <Fact>
     Public Sub J5_TestVolumeLevelsSetsTheWaveOutLevelBeforeEachSound()
         Ui.Home()
-        Ui.Run(Sub()
-                   Forms.Form1.Combobox_Beeps.SelectedIndex = 3
-                   Forms.Form1.ComboBox_Voice.SelectedIndex = 5
-                   Forms.Form1.Volume_Test_Button.PerformClick()
-               End Sub)
+        Ui.TestVolumeLevels(3, 5)
         ' The voice, level 5, plays last: 25 x 655.35 on both channels.
         Assert.Equal(&H40004000UI, Ui.Level())
         Ui.Run(Sub()

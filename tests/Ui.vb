@@ -186,6 +186,15 @@ Public Module Ui
         TimeZoneInfo.ClearCachedData()
     End Sub
 
+    ''' <summary>Chooses the buzzer and voice levels in the setup menu and presses TEST VOLUME LEVELS.</summary>
+    Public Sub TestVolumeLevels(ByVal beeps As Integer, ByVal voice As Integer)
+        Run(Sub()
+                Forms.Form1.Combobox_Beeps.SelectedIndex = beeps
+                Forms.Form1.ComboBox_Voice.SelectedIndex = voice
+                Forms.Form1.Volume_Test_Button.PerformClick()
+            End Sub)
+    End Sub
+
     ''' <summary>The level that the program last gave the wave-out device.</summary>
     Public Function Level() As UInteger
         Dim value As UInteger
