@@ -86,6 +86,7 @@ Public Class Form1
 
         If Time_Till_Shoot_Begins < 0 Then
             MsgBox("The time you select must be later than the present time of day")
+            Time_Till_Shoot_Begins = 0
         End If
 
         ' TimeSerial carries seconds over into minutes and hours. For example, 5430 becomes
@@ -176,9 +177,9 @@ Public Class Form1
             MsgBox("Starting End must be less than Number of Ends", MsgBoxStyle.Exclamation + _
                    MsgBoxStyle.OkOnly, "INPUT ERROR")
         Else
-            ' Practice ends are offered only when starting from end 1 and not resuming after an
-            ' early exit.
-            If Starting_End = 1 And Early_Timer_Exit = False Then
+            ' Practice ends are offered only when starting from end 1 on the 1st line and not
+            ' resuming after an early exit.
+            If Starting_End = 1 And Early_Timer_Exit = False And Starting_Line = 0 Then
                 ComboBox_Practice_YN.Enabled = True
             Else
                 ComboBox_Practice_YN.Text = "NO"
@@ -208,9 +209,10 @@ Public Class Form1
         If Starting_Line = 1 Then
             ComboBox_Practice_YN.Text = "NO"  ' cant have practice end on line 2
             Practice_Ends_Flag = "NO"
+            ComboBox_Practice_YN.Enabled = False
+        Else
+            ComboBox_Practice_YN.Enabled = True
         End If
-
-        ComboBox_Practice_YN.Enabled = True
 
     End Sub
 

@@ -39,9 +39,10 @@ Public Class SetupMenuTests
                                form.ComboBox_AB12.SelectedItem = "1 & 2"
                                form.AorBup_ComboBox.SelectedItem = "B / 2"
                                form.ComboBox_Starting_Line.SelectedItem = "2nd"
-                               Return Values()
+                               Return Values() & " " & form.ComboBox_Practice_YN.Enabled
                            End Function)
-        Assert.Equal("10 3 1 6 300 15 60 NO NO 1 & 2 B / 2 NO 2", shown)
+        ' Practice ends cannot be chosen on the 2nd line.
+        Assert.Equal("10 3 1 6 300 15 60 NO NO 1 & 2 B / 2 NO 2 False", shown)
         shown = Ui.Run(Function()
                            Dim form = Forms.Form1
                            form.ComboBox_Starting_End.SelectedItem = "1"
