@@ -158,9 +158,9 @@ Module Module1
         End If
         ' waveOutSetVolume takes the left channel in the low 16 bits and the right channel in the
         ' high 16 bits, so multiplying by 65536 copies the level into the high word. For example,
-        ' OneVolume &H8000 gives &H80008000, both channels at about half. OneVolume must fit in 0
-        ' to &HFFFF, or the shift overflows UInt32 and raises an OverflowException.
-        BothVolumes = ((OneVolume * 65536) Or OneVolume) 'Set value to both channels
+        ' OneVolume &H8000 gives &H80008000, both channels at about half. A value that already
+        ' holds both channels, such as BuzzerInitializeVolume, gives its low word to both.
+        BothVolumes = (((OneVolume And &HFFFF) * 65536) Or (OneVolume And &HFFFF)) 'Set value to both channels
         ' Device 0 is the first wave output device. The result code is stored in x, where zero
         ' means success. A failure leaves the previous level in place.
         x = waveOutSetVolume(0, BothVolumes)

@@ -113,6 +113,9 @@ Public Class SetupMenuTests
                End Sub)
         ' With the voice OFF, the buzzer, level 3, plays alone: 9 x 655.35.
         Assert.Equal(&H170A170AUI, Ui.Level())
+        ' A level that already holds both channels is set as it is.
+        Ui.Run(Sub() Volume_Level("BuzzerInitializeVolume"))
+        Assert.Equal(BuzzerInitializeVolume, Ui.Level())
     End Sub
 
     <Fact>
