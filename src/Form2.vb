@@ -121,7 +121,7 @@ Public Class Form2
         Form4.Shooting_Timer.Enabled = False
         Form4.Online_Timer.Enabled = False
         ' Exactly one of the two timers starts. With an online time of 0, shooting begins at once
-        ' and no double beep sounds.
+        ' on green and no double beep sounds.
         If MakeupMatchOnlineTime > 0 Then
             Buzzer(2)
             Makeup_Online_Timer.Enabled = True
@@ -130,6 +130,7 @@ Public Class Form2
         End If
 
         If MakeupMatchOnlineTime = 0 Then
+            BackColor = Green
             Makeup_Shoot_Timer.Enabled = True
         Else
             Makeup_Shoot_Timer.Enabled = False

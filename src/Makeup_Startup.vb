@@ -108,7 +108,7 @@ Public Class Makeup_Startup
             Me.Refresh()
             System.Threading.Thread.Sleep(50)
         Next
-        Form2.Activate() : Me.DialogResult = DialogResult.OK
+        Form2.Activate() : Me.DialogResult = DialogResult.OK : Me.Hide()
     End Sub
     Public Sub Cursor_Clip_Routine()
         Cursor.Clip = Shape1

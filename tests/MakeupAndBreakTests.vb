@@ -16,13 +16,19 @@ Public Class MakeupAndBreakTests
         Ui.WaitFor(Function() Ui.PostedStepEnded())
         ' 120 s an end for 3 arrows, so 2 arrows have 80 s.
         Ui.WaitFor(Function() shown.Contains("1:20"))
-        Assert.Equal("MAKEUP ARROWS - 2", Ui.Run(Function() Forms.Form2.End_Display.Text & " " & Forms.Form2.Line_Display.Text))
+        ' With no online time, shooting starts at once on green.
+        Assert.Equal("MAKEUP ARROWS - 2 LimeGreen", Ui.Run(Function() Forms.Form2.End_Display.Text & " " & Forms.Form2.Line_Display.Text & " " & Forms.Form2.BackColor.Name))
         Ui.Run(Sub()
                    Ui.Press(Forms.Form2, Keys.N)
                    Ui.Fast(Forms.Form2)
                End Sub)
         Ui.WaitFor(Function() Forms.Makeup_Startup.Visible)
         Assert.Equal({"1:20", "0:01", "0:00"}, shown.Skip(shown.IndexOf("1:20")))
+        ' A second makeup from the dialog that came back leaves the screen to its count.
+        Ui.Run(Sub() Ui.Press(Forms.Makeup_Startup, Keys.S))
+        Assert.False(Ui.Run(Function() Forms.Makeup_Startup.Visible))
+        Ui.Run(Sub() Ui.Press(Forms.Form2, Keys.N))
+        Ui.WaitFor(Function() Forms.Makeup_Startup.Visible)
         Ui.Run(Sub() Ui.Press(Forms.Makeup_Startup, Keys.X))
         Ui.Shown(Function() Forms.Form4)
         Assert.False(Ui.Run(Function() Application.OpenForms.OfType(Of Form2)().Any()))
