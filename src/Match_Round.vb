@@ -26,7 +26,7 @@ Public Class Match_Round
 
     Private Sub Form4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' S, C and R go through PerformClick, so they do nothing while that button is disabled or
-        ' hidden. N and P call the routines directly and work regardless.
+        ' hidden. N and P call the routines directly, which likewise check their buttons.
         If (e.KeyCode = Keys.S) Then
             Start_Timer.PerformClick()
 
@@ -187,6 +187,10 @@ Public Class Match_Round
 
     Public Sub Jump_To_Next_Line()
 
+        If Button1.Enabled = False Or Button1.Visible = False Then Exit Sub
+        ' Start has run and the lead-in has not handed over to the shooting timer yet.
+        Dim In_Lead_In As Boolean = MiddleOfShootingFlag_Match And PauseFlagShooting_Match = False
+
         Button1.Enabled = False
         Button1.Visible = False
         ' Pause must now act on the shooting timer, which runs the jump.
@@ -196,6 +200,11 @@ Public Class Match_Round
         ' and hands over to the shooting timer.
         OnlineTimeLeft = 0
         JumpFlag_Match = True
+        ' A jump in the lead-in only ends the lead-in, so archer 1 still shoots the full time.
+        If In_Lead_In Then
+            SecondsLeftToShoot = TimePerArrow_Match
+            JumpFlag_Match = False
+        End If
         ' Restoring this caption also stops a running pause flash on its next tick.
         Pause.Text = "PAUSE (P)"
         Match_Shooting_Timer.Enabled = True
@@ -368,6 +377,7 @@ Public Class Match_Round
 
     Public Sub Pause_Routine()
 
+        If Pause.Enabled = False Or Pause.Visible = False Then Exit Sub
         ' PauseFlagShooting_Match, not which timer is running, decides whether Pause acts on the
         ' lead-in or the shooting timer.
         If Match_Online_Timer.Enabled = True And PauseFlagShooting_Match = False Then

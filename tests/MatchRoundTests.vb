@@ -32,11 +32,20 @@ Public Class MatchRoundTests
     <Fact>
     Public Sub NextGoesStraightToTheNextArcherPauseHoldsAndRestartGoesBack()
         OpenMatch()
-        Ui.Run(Sub()
-                   Forms.Match_Round.Match_Online_Timer.Interval = 1
-                   Ui.Press(Forms.Match_Round, Keys.S)
-               End Sub)
-        Ui.WaitFor(Function() Forms.Match_Round.Match_Shooting_Timer.Enabled AndAlso Not Forms.Match_Round.Match_Online_Timer.Enabled)
+        ' Before Start, P and N start no timer.
+        Assert.Equal("False False True", Ui.Run(Function()
+                                                    Ui.Press(Forms.Match_Round, Keys.P)
+                                                    Ui.Press(Forms.Match_Round, Keys.N)
+                                                    Return String.Join(" ", Forms.Match_Round.Match_Online_Timer.Enabled,
+                                                                       Forms.Match_Round.Match_Shooting_Timer.Enabled, Forms.Match_Round.Start_Timer.Visible)
+                                                End Function))
+        Ui.Run(Sub() Ui.Press(Forms.Match_Round, Keys.S))
+        Ui.WaitFor(Function() Forms.Match_Round.Button1.Enabled)
+        ' Next in the lead-in ends the lead-in, and archer 1 still shoots the full time.
+        Ui.Run(Sub() Ui.Press(Forms.Match_Round, Keys.N))
+        Ui.WaitFor(Function() Forms.Match_Round.Shooting_Time_Display1.Text = "0:29")
+        Assert.Equal("ARCHER 1 ARROW 1", Ui.Run(Function() Ui.Fold(Forms.Match_Round.Archer_Arrow_Label.Text)))
+        Ui.WaitFor(Function() Forms.Match_Round.Button1.Enabled)
         Ui.Run(Sub() Ui.Press(Forms.Match_Round, Keys.N))
         Ui.WaitFor(Function() Forms.Match_Round.Archer_Arrow_Label.Text.StartsWith("ARCHER 2"))
         Dim running = Ui.Run(Function()
