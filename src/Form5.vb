@@ -138,7 +138,7 @@ Public Class Form5
         ' full time, e.g. 125 seconds shows 02:05.
         Break_Time_Display_Value = TimeSerial(0, 0, Break_Time_Second_Left) 'Enter the Secs in Time Serial to show the time
         Break_SecondValue = Second(Break_Time_Display_Value) 'Now extract only the seconds of the TimeSerial
-        Break_MinuteValue = Minute(Break_Time_Display_Value) 'Now extract only the minutes of the Timeserial
+        Break_MinuteValue = Hour(Break_Time_Display_Value) * 60 + Minute(Break_Time_Display_Value) 'Now extract the minutes of the Timeserial, with a whole hour as 60
 
         Big_Break_Time_Display.Text = Format(Break_MinuteValue, "00") & ":" & Format(Break_SecondValue, "00")
 
