@@ -6,7 +6,7 @@ Public Class Form1
     Dim FirstLine As String = "A"
     Dim SecondLine As String = "B"
 
-    Private Sub Form1_Load1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+    Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' A single click toggles a greeting's tick.
         CheckedListBox1.CheckOnClick = True
@@ -129,7 +129,7 @@ Public Class Form1
     End Sub
 
     'FLAG THAT SAYS IF THERE IS ONLY ONE LINE OF ARCHERS THAT NEED TO SHOOT OR NOT
-    Private Sub ComboBox_Single_Line_SelectedIndexChanged_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Single_Line.SelectedIndexChanged
+    Private Sub ComboBox_Single_Line_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Single_Line.SelectedIndexChanged
         If ComboBox_Single_Line.SelectedItem = "" Then
             SingleLineFlag = ComboBox_Single_Line.Text
         Else
@@ -686,7 +686,7 @@ Public Class Form1
         Buzzer_Level = My.Settings.Buzzer_Setting
         Voice_Level = My.Settings.Voice_Setting
         ' Setting Text to the saved level selects the item with that label. This overrides the
-        ' index 8 default chosen in Form1_Load1.
+        ' index 8 default chosen in Form1_Load.
         Combobox_Beeps.Text = Buzzer_Level
         ComboBox_Voice.Text = Voice_Level
 

@@ -322,7 +322,7 @@ Public Class Form2
     ''' ticks give about 0.9 s before the stored colour is applied. Color_Time is not reset on
     ''' entry; it is only reset when it reaches 9.
     ''' </summary>
-    Private Sub Makeup_Color_Change_Timer_Tick_1(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Makeup_Color_Change_Timer.Tick
+    Private Sub Makeup_Color_Change_Timer_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Makeup_Color_Change_Timer.Tick
 
         Color_Time = Color_Time + 1
 

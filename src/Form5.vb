@@ -15,7 +15,7 @@ Public Class Form5
     Dim Break_Clear_Flag As Boolean = False
     Dim Break_Time As Byte = 15
 
-    Private Sub Form4_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
+    Private Sub Form5_KeyDown(ByVal sender As System.Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles MyBase.KeyDown
 
         ' KeyPreview is set on load, so these keys reach the form even when a button or the list
         ' has focus.

@@ -24,7 +24,7 @@ Public Class Match_Round
     Dim CurrentArcher As Byte = 1
     Dim CurrentArrow As Byte = 1
 
-    Private Sub Form4_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
+    Private Sub Match_Round_KeyDown(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyEventArgs) Handles Me.KeyDown
         ' S, C and R go through PerformClick, so they do nothing while that button is disabled or
         ' hidden. N and P call the routines directly, which likewise check their buttons.
         If (e.KeyCode = Keys.S) Then
@@ -46,7 +46,7 @@ Public Class Match_Round
         End If
     End Sub
 
-    Private Sub Form4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub Match_Round_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         ' The form sees key presses before the focused button does.
         Me.KeyPreview = True
         Starting_End_Match = 1
