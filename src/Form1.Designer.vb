@@ -60,7 +60,7 @@ Partial Class Form1
         Me.VoiceYN = New System.Windows.Forms.Label()
         Me.Combobox_Beeps = New System.Windows.Forms.ComboBox()
         Me.BeepYN = New System.Windows.Forms.Label()
-        Me.ComboBox1 = New System.Windows.Forms.ComboBox()
+        Me.ComboBox_Start_Time = New System.Windows.Forms.ComboBox()
         Me.GroupBox_Greeting = New System.Windows.Forms.GroupBox()
         Me.GroupBox3 = New System.Windows.Forms.GroupBox()
         Me.ComboBox_Save_Location = New System.Windows.Forms.ComboBox()
@@ -77,7 +77,7 @@ Partial Class Form1
         Me.GroupBox2 = New System.Windows.Forms.GroupBox()
         Me.ShowGreetingYesNoComboBox = New System.Windows.Forms.ComboBox()
         Me.GreetingsOnOff = New System.Windows.Forms.Label()
-        Me.CheckedListBox1 = New System.Windows.Forms.CheckedListBox()
+        Me.CheckedListBox_Greetings = New System.Windows.Forms.CheckedListBox()
         Me.ComboBox_Greeting_Seconds = New System.Windows.Forms.ComboBox()
         Me.Scroll_Greetings_Time = New System.Windows.Forms.Label()
         Me.Calculated_TTS_Label = New System.Windows.Forms.Label()
@@ -540,20 +540,20 @@ Partial Class Form1
         Me.ToolTip1.SetToolTip(Me.BeepYN, "Adjusts the Timing Buzzer volume relative to the" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "Voice Announcement volume. Set the volum" & _
         "e to" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & """OFF"" to disable the Buzzer. This setting does not change" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & "the main computer volume setting.")
         '
-        'ComboBox1
+        'ComboBox_Start_Time
         '
-        Me.ComboBox1.AutoCompleteCustomSource.AddRange(New String() {"9:00 AM", "9:30 AM", "10:00 AM", "10:30 AM"})
-        Me.ComboBox1.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
-        Me.ComboBox1.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ComboBox1.FormattingEnabled = True
-        Me.ComboBox1.Items.AddRange(New Object() {"7:00 AM", "7:15 AM", "7:30 AM", "7:45 AM", "8:00 AM", "8:15 AM", "8:30 AM", "8:45 AM", "9:00 AM", "9:15 AM", "9:30 AM", "9:45 AM", "10:00 AM", "10:15 AM", "10:30 AM", "10:45 AM", "11:00 AM", "11:15 AM", "11:30 AM", "11:45 AM", "12:00 PM", "12:15 PM", "12:30 PM", "12:45 PM", "1:00 PM", "1:15 PM", "1:30 PM", "1:45 PM", "2:00 PM", "2:15 PM", "2:30 PM", "2:45 PM", "3:00 PM", "3:15 PM", "3:30 PM", "3:45 PM", "4:00 PM", "4:15 PM", "4:30 PM", "4:45 PM", "5:00 PM", "5:15 PM", "5:30 PM", _
+        Me.ComboBox_Start_Time.AutoCompleteCustomSource.AddRange(New String() {"9:00 AM", "9:30 AM", "10:00 AM", "10:30 AM"})
+        Me.ComboBox_Start_Time.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBox_Start_Time.Font = New System.Drawing.Font("Microsoft Sans Serif", 12.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ComboBox_Start_Time.FormattingEnabled = True
+        Me.ComboBox_Start_Time.Items.AddRange(New Object() {"7:00 AM", "7:15 AM", "7:30 AM", "7:45 AM", "8:00 AM", "8:15 AM", "8:30 AM", "8:45 AM", "9:00 AM", "9:15 AM", "9:30 AM", "9:45 AM", "10:00 AM", "10:15 AM", "10:30 AM", "10:45 AM", "11:00 AM", "11:15 AM", "11:30 AM", "11:45 AM", "12:00 PM", "12:15 PM", "12:30 PM", "12:45 PM", "1:00 PM", "1:15 PM", "1:30 PM", "1:45 PM", "2:00 PM", "2:15 PM", "2:30 PM", "2:45 PM", "3:00 PM", "3:15 PM", "3:30 PM", "3:45 PM", "4:00 PM", "4:15 PM", "4:30 PM", "4:45 PM", "5:00 PM", "5:15 PM", "5:30 PM", _
             "5:45 PM", "6:00 PM", "6:15 PM", "6:30 PM", "6:45 PM", "7:00 PM", "7:15 PM", "7:30 PM", "7:45 PM", "8:00 PM", "8:15 PM", "8:30 PM", "8:45 PM", "9:00 PM", "9:15 PM", "9:30 PM", "9:45 PM", "10:00PM", "10:15PM", "10:30PM", "10:45 PM", "11:00 PM", "11:15 PM", "11:30 PM", "11:45 PM"})
-        Me.ComboBox1.Location = New System.Drawing.Point(137, 49)
-        Me.ComboBox1.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
-        Me.ComboBox1.MaxDropDownItems = 16
-        Me.ComboBox1.Name = "ComboBox1"
-        Me.ComboBox1.Size = New System.Drawing.Size(102, 28)
-        Me.ComboBox1.TabIndex = 11
+        Me.ComboBox_Start_Time.Location = New System.Drawing.Point(137, 49)
+        Me.ComboBox_Start_Time.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.ComboBox_Start_Time.MaxDropDownItems = 16
+        Me.ComboBox_Start_Time.Name = "ComboBox_Start_Time"
+        Me.ComboBox_Start_Time.Size = New System.Drawing.Size(102, 28)
+        Me.ComboBox_Start_Time.TabIndex = 11
         '
         'GroupBox_Greeting
         '
@@ -716,7 +716,7 @@ Partial Class Form1
         '
         Me.GroupBox2.Controls.Add(Me.ShowGreetingYesNoComboBox)
         Me.GroupBox2.Controls.Add(Me.GreetingsOnOff)
-        Me.GroupBox2.Controls.Add(Me.CheckedListBox1)
+        Me.GroupBox2.Controls.Add(Me.CheckedListBox_Greetings)
         Me.GroupBox2.Controls.Add(Me.ComboBox_Greeting_Seconds)
         Me.GroupBox2.Controls.Add(Me.Scroll_Greetings_Time)
         Me.GroupBox2.Location = New System.Drawing.Point(13, 351)
@@ -751,19 +751,19 @@ Partial Class Form1
         Me.GreetingsOnOff.Text = "SHOW GREETINGS"
         Me.ToolTip1.SetToolTip(Me.GreetingsOnOff, resources.GetString("GreetingsOnOff.ToolTip"))
         '
-        'CheckedListBox1
+        'CheckedListBox_Greetings
         '
-        Me.CheckedListBox1.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
-        Me.CheckedListBox1.BorderStyle = System.Windows.Forms.BorderStyle.None
-        Me.CheckedListBox1.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.CheckedListBox1.FormattingEnabled = True
-        Me.CheckedListBox1.Items.AddRange(New Object() {"GREETING 1", "GREETING 2", "GREETING 3", "GREETING 4", "GREETING 5", "GREETING 6"})
-        Me.CheckedListBox1.Location = New System.Drawing.Point(16, 57)
-        Me.CheckedListBox1.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
-        Me.CheckedListBox1.MultiColumn = True
-        Me.CheckedListBox1.Name = "CheckedListBox1"
-        Me.CheckedListBox1.Size = New System.Drawing.Size(240, 63)
-        Me.CheckedListBox1.TabIndex = 27
+        Me.CheckedListBox_Greetings.BackColor = System.Drawing.Color.FromArgb(CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(224, Byte), Integer))
+        Me.CheckedListBox_Greetings.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.CheckedListBox_Greetings.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CheckedListBox_Greetings.FormattingEnabled = True
+        Me.CheckedListBox_Greetings.Items.AddRange(New Object() {"GREETING 1", "GREETING 2", "GREETING 3", "GREETING 4", "GREETING 5", "GREETING 6"})
+        Me.CheckedListBox_Greetings.Location = New System.Drawing.Point(16, 57)
+        Me.CheckedListBox_Greetings.Margin = New System.Windows.Forms.Padding(2, 3, 2, 3)
+        Me.CheckedListBox_Greetings.MultiColumn = True
+        Me.CheckedListBox_Greetings.Name = "CheckedListBox_Greetings"
+        Me.CheckedListBox_Greetings.Size = New System.Drawing.Size(240, 63)
+        Me.CheckedListBox_Greetings.TabIndex = 27
         '
         'ComboBox_Greeting_Seconds
         '
@@ -922,7 +922,7 @@ Partial Class Form1
         'GroupBox_TTS2
         '
         Me.GroupBox_TTS2.Controls.Add(Me.Label3)
-        Me.GroupBox_TTS2.Controls.Add(Me.ComboBox1)
+        Me.GroupBox_TTS2.Controls.Add(Me.ComboBox_Start_Time)
         Me.GroupBox_TTS2.Controls.Add(Me.Start_Shoot_Countdown)
         Me.GroupBox_TTS2.Controls.Add(Me.Calculated_TTS_Label)
         Me.GroupBox_TTS2.Font = New System.Drawing.Font("Arial", 12.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
@@ -1014,7 +1014,7 @@ Partial Class Form1
     Friend WithEvents BeepYN As System.Windows.Forms.Label
     Friend WithEvents ComboBox_Practice_YN As System.Windows.Forms.ComboBox
     Friend WithEvents Practice_YN As System.Windows.Forms.Label
-    Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
+    Friend WithEvents ComboBox_Start_Time As System.Windows.Forms.ComboBox
     Friend WithEvents GroupBox_Greeting As System.Windows.Forms.GroupBox
     Friend WithEvents Label3 As System.Windows.Forms.Label
     Friend WithEvents ComboBox_Starting_End As System.Windows.Forms.ComboBox
@@ -1031,7 +1031,7 @@ Partial Class Form1
     Friend WithEvents Clear_Greeting_Textbox As System.Windows.Forms.Button
     Friend WithEvents Scroll_Greetings_Time As System.Windows.Forms.Label
     Friend WithEvents ComboBox_Greeting_Seconds As System.Windows.Forms.ComboBox
-    Friend WithEvents CheckedListBox1 As System.Windows.Forms.CheckedListBox
+    Friend WithEvents CheckedListBox_Greetings As System.Windows.Forms.CheckedListBox
     Friend WithEvents Save_Greetings As System.Windows.Forms.Button
     Friend WithEvents Greeting_6 As System.Windows.Forms.RadioButton
     Friend WithEvents Save_Greeting_Label As System.Windows.Forms.Label

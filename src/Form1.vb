@@ -9,7 +9,7 @@ Public Class Form1
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
 
         ' A single click toggles a greeting's tick.
-        CheckedListBox1.CheckOnClick = True
+        CheckedListBox_Greetings.CheckOnClick = True
         ShowGreetingYesNoComboBox.Text = "NO"
         ComboBox_Greeting_Seconds.Text = "10"
         ComboBox_Warning.Text = 30
@@ -27,12 +27,12 @@ Public Class Form1
     Private Sub SETUP_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles SETUP.Click
         ' If no greeting is ticked, greeting display is forced off. This must happen before the
         ' timer window opens so that window sees the flag.
-        If CheckedListBox1.GetItemChecked(0) = False And _
-            CheckedListBox1.GetItemChecked(1) = False And _
-            CheckedListBox1.GetItemChecked(2) = False And _
-            CheckedListBox1.GetItemChecked(3) = False And _
-            CheckedListBox1.GetItemChecked(4) = False And _
-            CheckedListBox1.GetItemChecked(5) = False Then
+        If CheckedListBox_Greetings.GetItemChecked(0) = False And _
+            CheckedListBox_Greetings.GetItemChecked(1) = False And _
+            CheckedListBox_Greetings.GetItemChecked(2) = False And _
+            CheckedListBox_Greetings.GetItemChecked(3) = False And _
+            CheckedListBox_Greetings.GetItemChecked(4) = False And _
+            CheckedListBox_Greetings.GetItemChecked(5) = False Then
             ShowGreetingYesNoComboBox.Text = "NO"
             GreetingsOnOffB = False
         End If
@@ -66,13 +66,13 @@ Public Class Form1
     ''' This handles SelectedIndexChanged, so it also runs when Text is set from code and selects
     ''' an item.
     ''' </summary>
-    Private Sub ComboBox1_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox1.SelectedIndexChanged
+    Private Sub ComboBox_Start_Time_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBox_Start_Time.SelectedIndexChanged
 
         ' An empty selection is Nothing, and Nothing compares equal to "" in VB, so the typed Text
         ' is used instead. The other combo handlers use the same fallback.
-        If ComboBox1.SelectedItem = "" Then
-            Time_of_Shoot = ComboBox1.Text
-        Else : Time_of_Shoot = ComboBox1.SelectedItem
+        If ComboBox_Start_Time.SelectedItem = "" Then
+            Time_of_Shoot = ComboBox_Start_Time.Text
+        Else : Time_of_Shoot = ComboBox_Start_Time.SelectedItem
         End If
 
 
@@ -108,12 +108,12 @@ Public Class Form1
     Private Sub Start_Shoot_Countdown_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Start_Shoot_Countdown.Click
 
         ' Same rule as SETUP_Click, applied before the countdown starts.
-        If CheckedListBox1.GetItemChecked(0) = False And _
-           CheckedListBox1.GetItemChecked(1) = False And _
-           CheckedListBox1.GetItemChecked(2) = False And _
-           CheckedListBox1.GetItemChecked(3) = False And _
-           CheckedListBox1.GetItemChecked(4) = False And _
-           CheckedListBox1.GetItemChecked(5) = False Then
+        If CheckedListBox_Greetings.GetItemChecked(0) = False And _
+           CheckedListBox_Greetings.GetItemChecked(1) = False And _
+           CheckedListBox_Greetings.GetItemChecked(2) = False And _
+           CheckedListBox_Greetings.GetItemChecked(3) = False And _
+           CheckedListBox_Greetings.GetItemChecked(4) = False And _
+           CheckedListBox_Greetings.GetItemChecked(5) = False Then
             ShowGreetingYesNoComboBox.Text = "NO"
             GreetingsOnOffB = False
         End If

@@ -59,7 +59,7 @@ Public Class Form3
 
     End Sub
     Sub Start_Shoot_Countdown_Click()
-        Time_of_Shoot = Form1.ComboBox1.SelectedItem
+        Time_of_Shoot = Form1.ComboBox_Start_Time.SelectedItem
         ' Only hour and minute count; any seconds in the selected time are dropped.
         Time_of_Shoot_Seconds = (Time_of_Shoot.Hour * 3600) + (Time_of_Shoot.Minute * 60)     'Time of shoot beginning in seconds
 
@@ -188,7 +188,7 @@ Public Class Form3
                 If Scroll_Counter = 5 Then Scroll_Counter = -1  'if the loop hits the 6th slot, reset to slot 1
                 Scroll_Counter = Scroll_Counter + 1          'increment our loop only by one slot
                 If Scroll_Counter = -1 Then Scroll_Counter = 0   'this segment is necessary, since when both the above statements are true, it sets the loop = 0, and then they increment to 1, hence zero is never examined.
-                If Form1.CheckedListBox1.GetItemChecked(Scroll_Counter) = True Then Exit While
+                If Form1.CheckedListBox_Greetings.GetItemChecked(Scroll_Counter) = True Then Exit While
             End While
             'gives us value of "scroll counter" to use as the correct index
             If Scroll_Counter + 1 = 1 Then

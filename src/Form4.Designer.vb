@@ -26,10 +26,10 @@ Partial Class Form4
         Me.Start_Makeup = New System.Windows.Forms.Button()
         Me.Start_Timer = New System.Windows.Forms.Button()
         Me.Restart_Line = New System.Windows.Forms.Button()
-        Me.Button1 = New System.Windows.Forms.Button()
+        Me.Next_Line = New System.Windows.Forms.Button()
         Me.MenuStrip1 = New System.Windows.Forms.MenuStrip()
         Me.STARTToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.GToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.GotoNextLineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.RestartLineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.StartMakeupEndsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReturnToMainToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -115,20 +115,20 @@ Partial Class Form4
         Me.Restart_Line.Text = "RESTART LINE (R)"
         Me.Restart_Line.UseVisualStyleBackColor = False
         '
-        'Button1
+        'Next_Line
         '
-        Me.Button1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(160, 728)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(152, 24)
-        Me.Button1.TabIndex = 31
-        Me.Button1.Text = "GOTO NEXT LINE (N)"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.Next_Line.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Next_Line.Location = New System.Drawing.Point(160, 728)
+        Me.Next_Line.Name = "Next_Line"
+        Me.Next_Line.Size = New System.Drawing.Size(152, 24)
+        Me.Next_Line.TabIndex = 31
+        Me.Next_Line.Text = "GOTO NEXT LINE (N)"
+        Me.Next_Line.UseVisualStyleBackColor = False
         '
         'MenuStrip1
         '
         Me.MenuStrip1.BackColor = System.Drawing.Color.Transparent
-        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.STARTToolStripMenuItem, Me.GToolStripMenuItem, Me.RestartLineToolStripMenuItem, Me.StartMakeupEndsToolStripMenuItem, Me.ReturnToMainToolStripMenuItem, Me.PauseToolStripMenuItem})
+        Me.MenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.STARTToolStripMenuItem, Me.GotoNextLineToolStripMenuItem, Me.RestartLineToolStripMenuItem, Me.StartMakeupEndsToolStripMenuItem, Me.ReturnToMainToolStripMenuItem, Me.PauseToolStripMenuItem})
         Me.MenuStrip1.Location = New System.Drawing.Point(0, 0)
         Me.MenuStrip1.Name = "MenuStrip1"
         Me.MenuStrip1.Size = New System.Drawing.Size(1024, 24)
@@ -143,12 +143,12 @@ Partial Class Form4
         Me.STARTToolStripMenuItem.Size = New System.Drawing.Size(51, 20)
         Me.STARTToolStripMenuItem.Text = "START"
         '
-        'GToolStripMenuItem
+        'GotoNextLineToolStripMenuItem
         '
-        Me.GToolStripMenuItem.Name = "GToolStripMenuItem"
-        Me.GToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
-        Me.GToolStripMenuItem.Size = New System.Drawing.Size(84, 20)
-        Me.GToolStripMenuItem.Text = "GotoNextLine"
+        Me.GotoNextLineToolStripMenuItem.Name = "GotoNextLineToolStripMenuItem"
+        Me.GotoNextLineToolStripMenuItem.ShortcutKeys = CType((System.Windows.Forms.Keys.Alt Or System.Windows.Forms.Keys.N), System.Windows.Forms.Keys)
+        Me.GotoNextLineToolStripMenuItem.Size = New System.Drawing.Size(84, 20)
+        Me.GotoNextLineToolStripMenuItem.Text = "GotoNextLine"
         '
         'RestartLineToolStripMenuItem
         '
@@ -289,7 +289,7 @@ Partial Class Form4
         Me.Controls.Add(Me.LargeEndDisplay)
         Me.Controls.Add(Me.Pause)
         Me.Controls.Add(Me.End_Display)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Next_Line)
         Me.Controls.Add(Me.Restart_Line)
         Me.Controls.Add(Me.Start_Timer)
         Me.Controls.Add(Me.Start_Makeup)
@@ -318,10 +318,10 @@ Partial Class Form4
     Friend WithEvents Start_Makeup As System.Windows.Forms.Button
     Friend WithEvents Start_Timer As System.Windows.Forms.Button
     Friend WithEvents Restart_Line As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Next_Line As System.Windows.Forms.Button
     Friend WithEvents MenuStrip1 As System.Windows.Forms.MenuStrip
     Friend WithEvents STARTToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents GToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents GotoNextLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RestartLineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents StartMakeupEndsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReturnToMainToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -55,7 +55,7 @@ Public Class Form4
         Return_to_Menu.FlatStyle = FlatStyle.Flat
         Start_Makeup.FlatStyle = FlatStyle.Flat
         Restart_Line.FlatStyle = FlatStyle.Flat
-        Button1.FlatStyle = FlatStyle.Flat
+        Next_Line.FlatStyle = FlatStyle.Flat
         Break_Timer.FlatStyle = FlatStyle.Flat
         Pause.FlatStyle = FlatStyle.Flat
 
@@ -228,13 +228,13 @@ Early_Exit_Reset:
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Next_Line_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Next_Line.Click
 
         Jump_To_Next_Line()
 
     End Sub
 
-    Private Sub GToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GToolStripMenuItem.Click
+    Private Sub GotoNextLineToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles GotoNextLineToolStripMenuItem.Click
 
     End Sub
 
@@ -295,7 +295,7 @@ Early_Exit_Reset:
         Return_to_Menu.Enabled = True
         Start_Makeup.Enabled = True
         Start_Timer.Enabled = True
-        Button1.Enabled = False
+        Next_Line.Enabled = False
         Pause.Enabled = False
         Restart_Line.Enabled = False
 
@@ -308,7 +308,7 @@ Early_Exit_Reset:
         ReturnToMainToolStripMenuItem.Enabled = True
         StartMakeupEndsToolStripMenuItem.Enabled = True
         STARTToolStripMenuItem.Enabled = True
-        GToolStripMenuItem.Enabled = False
+        GotoNextLineToolStripMenuItem.Enabled = False
         PauseToolStripMenuItem.Enabled = False
         RestartLineToolStripMenuItem.Enabled = False
 
@@ -359,16 +359,16 @@ Early_Exit_Reset:
 
     Sub Jump_To_Next_Line()
 
-        If Button1.Enabled = True And Button1.Visible = True Then
+        If Next_Line.Enabled = True And Next_Line.Visible = True Then
         Else
             Exit Sub
         End If
 
-        Button1.Enabled = False
-        Button1.Visible = False
+        Next_Line.Enabled = False
+        Next_Line.Visible = False
         Pause.Enabled = False
         Pause.Text = "PAUSE (P)"
-        GToolStripMenuItem.Enabled = False
+        GotoNextLineToolStripMenuItem.Enabled = False
         PauseToolStripMenuItem.Enabled = False
 
         Online_Timer.Enabled = False
@@ -407,15 +407,15 @@ Early_Exit_Reset:
         ' The next-line control appears on the first walk-up tick for a line that opens an end,
         ' and five ticks later otherwise.
         If OnlineTimeLeft = OnlineTime And Is_End_Oddx2 = True Then
-            Button1.Visible = True
-            Button1.Enabled = True
-            GToolStripMenuItem.Enabled = True
+            Next_Line.Visible = True
+            Next_Line.Enabled = True
+            GotoNextLineToolStripMenuItem.Enabled = True
         End If
 
         If OnlineTimeLeft = OnlineTime - 5 And Is_End_Oddx2 = False Then
-            Button1.Visible = True
-            Button1.Enabled = True
-            GToolStripMenuItem.Enabled = True
+            Next_Line.Visible = True
+            Next_Line.Enabled = True
+            GotoNextLineToolStripMenuItem.Enabled = True
         End If
 
         ' At 1 the walk-up hands over. This tick still shows 0:01, and the first shooting tick
@@ -454,9 +454,9 @@ Early_Exit_Reset:
 
         ' On a line that opens an end, the next-line control is withdrawn with two seconds left.
         If SecondsLeftToShoot = 2 And Is_End_Oddx2 = True Then
-            Button1.Visible = False
-            Button1.Enabled = False
-            GToolStripMenuItem.Enabled = False
+            Next_Line.Visible = False
+            Next_Line.Enabled = False
+            GotoNextLineToolStripMenuItem.Enabled = False
         End If
 
         'End of Shooting Time
@@ -483,7 +483,7 @@ Early_Exit_Reset:
             Start_Makeup.Enabled = True
             Start_Timer.Enabled = True
             Break_Timer.Enabled = True
-            Button1.Enabled = False
+            Next_Line.Enabled = False
 
             Pause.Enabled = False
             Restart_Line.Enabled = False
@@ -495,16 +495,16 @@ Early_Exit_Reset:
             ReturnToMainToolStripMenuItem.Enabled = True
             StartMakeupEndsToolStripMenuItem.Enabled = True
             STARTToolStripMenuItem.Enabled = True
-            GToolStripMenuItem.Enabled = False
+            GotoNextLineToolStripMenuItem.Enabled = False
             PauseToolStripMenuItem.Enabled = False
             RestartLineToolStripMenuItem.Enabled = False
         End If
 
         'Next Line - paused so shot manually or at end of shooting time if not paused
         If Is_End_Oddx2 = True And SecondsLeftToShoot = 0 Then
-            Button1.Enabled = False
-            Button1.Visible = True
-            GToolStripMenuItem.Enabled = False
+            Next_Line.Enabled = False
+            Next_Line.Visible = True
+            GotoNextLineToolStripMenuItem.Enabled = False
         ElseIf Is_End_Oddx2 = False And SecondsLeftToShoot = 0 Then
             Start_Shooting_Timer()
         Else
@@ -648,7 +648,7 @@ Early_Exit_Reset:
         Return_to_Menu.Enabled = True
         Start_Makeup.Enabled = True
         Start_Timer.Enabled = True
-        Button1.Enabled = False
+        Next_Line.Enabled = False
         Pause.Enabled = False
         Pause.Text = "PAUSE (P)"
         Restart_Line.Enabled = False
@@ -663,7 +663,7 @@ Early_Exit_Reset:
         ReturnToMainToolStripMenuItem.Enabled = True
         StartMakeupEndsToolStripMenuItem.Enabled = True
         STARTToolStripMenuItem.Enabled = True
-        GToolStripMenuItem.Enabled = True
+        GotoNextLineToolStripMenuItem.Enabled = True
         PauseToolStripMenuItem.Enabled = True
         RestartLineToolStripMenuItem.Enabled = True
 

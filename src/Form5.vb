@@ -332,7 +332,7 @@ Public Class Form5
             End If
 
 
-            If Form1.CheckedListBox1.GetItemChecked(Scroll_Counter) = True Then
+            If Form1.CheckedListBox_Greetings.GetItemChecked(Scroll_Counter) = True Then
                 Exit Do
             End If
         Loop

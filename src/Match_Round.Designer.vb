@@ -26,7 +26,7 @@ Partial Class Match_Round
         Me.Shooting_Time_Display1 = New System.Windows.Forms.Label
         Me.Archer_Arrow_Label = New System.Windows.Forms.Label
         Me.Start_Timer = New System.Windows.Forms.Button
-        Me.Button1 = New System.Windows.Forms.Button
+        Me.Next_Line = New System.Windows.Forms.Button
         Me.Pause = New System.Windows.Forms.Button
         Me.Return_to_Menu = New System.Windows.Forms.Button
         Me.Restart_Line = New System.Windows.Forms.Button
@@ -71,15 +71,15 @@ Partial Class Match_Round
         Me.Start_Timer.Text = "START (S)"
         Me.Start_Timer.UseVisualStyleBackColor = False
         '
-        'Button1
+        'Next_Line
         '
-        Me.Button1.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Button1.Location = New System.Drawing.Point(272, 728)
-        Me.Button1.Name = "Button1"
-        Me.Button1.Size = New System.Drawing.Size(152, 24)
-        Me.Button1.TabIndex = 50
-        Me.Button1.Text = "GOTO NEXT LINE (N)"
-        Me.Button1.UseVisualStyleBackColor = False
+        Me.Next_Line.Font = New System.Drawing.Font("Arial", 9.0!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Next_Line.Location = New System.Drawing.Point(272, 728)
+        Me.Next_Line.Name = "Next_Line"
+        Me.Next_Line.Size = New System.Drawing.Size(152, 24)
+        Me.Next_Line.TabIndex = 50
+        Me.Next_Line.Text = "GOTO NEXT LINE (N)"
+        Me.Next_Line.UseVisualStyleBackColor = False
         '
         'Pause
         '
@@ -144,7 +144,7 @@ Partial Class Match_Round
         Me.Controls.Add(Me.Restart_Line)
         Me.Controls.Add(Me.Return_to_Menu)
         Me.Controls.Add(Me.Pause)
-        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.Next_Line)
         Me.Controls.Add(Me.Start_Timer)
         Me.Controls.Add(Me.Archer_Arrow_Label)
         Me.Controls.Add(Me.Shooting_Time_Display1)
@@ -158,7 +158,7 @@ Partial Class Match_Round
     Friend WithEvents Shooting_Time_Display1 As System.Windows.Forms.Label
     Friend WithEvents Archer_Arrow_Label As System.Windows.Forms.Label
     Friend WithEvents Start_Timer As System.Windows.Forms.Button
-    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents Next_Line As System.Windows.Forms.Button
     Friend WithEvents Pause As System.Windows.Forms.Button
     Friend WithEvents Return_to_Menu As System.Windows.Forms.Button
     Friend WithEvents Restart_Line As System.Windows.Forms.Button

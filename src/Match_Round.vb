@@ -68,7 +68,7 @@ Public Class Match_Round
         Start_Timer.FlatStyle = FlatStyle.Flat
         Return_to_Menu.FlatStyle = FlatStyle.Flat
         Restart_Line.FlatStyle = FlatStyle.Flat
-        Button1.FlatStyle = FlatStyle.Flat
+        Next_Line.FlatStyle = FlatStyle.Flat
         Pause.FlatStyle = FlatStyle.Flat
         Clear_Button.FlatStyle = FlatStyle.Flat
 
@@ -99,7 +99,7 @@ Public Class Match_Round
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
+    Private Sub Next_Line_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Next_Line.Click
         Jump_To_Next_Line()
     End Sub
 
@@ -122,7 +122,7 @@ Public Class Match_Round
 
         Return_to_Menu.Enabled = True
         Start_Timer.Enabled = True
-        Button1.Enabled = False
+        Next_Line.Enabled = False
         Pause.Enabled = False
         Restart_Line.Enabled = False
 
@@ -141,13 +141,13 @@ Public Class Match_Round
         If MiddleOfShootingFlag_Match = True Then
             Start_Timer.Enabled = False
             Return_to_Menu.Enabled = False
-            Button1.Enabled = True
+            Next_Line.Enabled = True
             Pause.Enabled = True
             Restart_Line.Enabled = True
 
             Start_Timer.Visible = False
             Return_to_Menu.Visible = False
-            Button1.Visible = True
+            Next_Line.Visible = True
             Pause.Visible = True
             Restart_Line.Visible = True
 
@@ -187,12 +187,12 @@ Public Class Match_Round
 
     Public Sub Jump_To_Next_Line()
 
-        If Button1.Enabled = False Or Button1.Visible = False Then Exit Sub
+        If Next_Line.Enabled = False Or Next_Line.Visible = False Then Exit Sub
         ' Start has run and the lead-in has not handed over to the shooting timer yet.
         Dim In_Lead_In As Boolean = MiddleOfShootingFlag_Match And PauseFlagShooting_Match = False
 
-        Button1.Enabled = False
-        Button1.Visible = False
+        Next_Line.Enabled = False
+        Next_Line.Visible = False
         ' Pause must now act on the shooting timer, which runs the jump.
         PauseFlagShooting_Match = True
         SecondsLeftToShoot = 0
@@ -224,8 +224,8 @@ Public Class Match_Round
         Shooting_Time_Display1.Text = Format(Minutevalue_Match, "0") & ":" & Format(Secondvalue_Match, "00")
 
         If (OnlineTimeLeft = OnlineTime_Match) Then
-            Button1.Visible = True
-            Button1.Enabled = True
+            Next_Line.Visible = True
+            Next_Line.Enabled = True
         End If
 
         ' The lead-in hands over after showing 0:01. A 10 second lead-in shows 0:10 down to 0:01
@@ -258,13 +258,13 @@ Public Class Match_Round
 
         ' Next-line is offered from 2 seconds into a shot and withdrawn at 1 second left.
         If (SecondsLeftToShoot = TimePerArrow_Match - 2) Then
-            Button1.Visible = True
-            Button1.Enabled = True
+            Next_Line.Visible = True
+            Next_Line.Enabled = True
         End If
 
         If (SecondsLeftToShoot = 1) Then
-            Button1.Visible = False
-            Button1.Enabled = False
+            Next_Line.Visible = False
+            Next_Line.Enabled = False
         End If
 
         ' The last shot of the round is archer 2, arrow 3, which is six shots in all.
@@ -277,12 +277,12 @@ Public Class Match_Round
         If CurrentArrow = 3 And CurrentArcher = 2 And SecondsLeftToShoot = 0 Then
             Start_Timer.Enabled = False
             Return_to_Menu.Enabled = True
-            Button1.Enabled = False
+            Next_Line.Enabled = False
             Pause.Enabled = False
             Restart_Line.Enabled = False
             Start_Timer.Visible = False
             Return_to_Menu.Visible = True
-            Button1.Visible = False
+            Next_Line.Visible = False
             Pause.Visible = False
             Restart_Line.Visible = False
             Match_Shooting_Timer.Enabled = False
@@ -305,12 +305,12 @@ Public Class Match_Round
                 Match_Shooting_Timer.Enabled = False
                 Start_Timer.Enabled = True
                 Return_to_Menu.Enabled = True
-                Button1.Enabled = False
+                Next_Line.Enabled = False
                 Pause.Enabled = False
                 Restart_Line.Enabled = True
                 Start_Timer.Visible = True
                 Return_to_Menu.Visible = True
-                Button1.Visible = False
+                Next_Line.Visible = False
                 Pause.Visible = False
                 Restart_Line.Visible = True
                 Me.BackColor = Red
@@ -363,7 +363,7 @@ Public Class Match_Round
 
         Return_to_Menu.Enabled = True
         Start_Timer.Enabled = True
-        Button1.Enabled = False
+        Next_Line.Enabled = False
         Pause.Enabled = False
         Restart_Line.Enabled = False
         Start_Timer.Visible = True
@@ -422,12 +422,12 @@ Public Class Match_Round
 
         Return_to_Menu.Enabled = True
         Start_Timer.Enabled = True
-        Button1.Enabled = False
+        Next_Line.Enabled = False
         Pause.Enabled = False
         Restart_Line.Enabled = False
         Start_Timer.Visible = True
         Return_to_Menu.Visible = True
-        Button1.Visible = True
+        Next_Line.Visible = True
         Pause.Visible = True
         Pause.Text = "PAUSE (P)"
         Restart_Line.Visible = True

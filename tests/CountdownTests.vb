@@ -4,7 +4,7 @@ Public Class CountdownTests
     Private Shared Sub StartCountdown()
         Ui.Midday()
         Ui.Run(Sub()
-                   Forms.Form1.ComboBox1.SelectedItem = "3:00 PM"
+                   Forms.Form1.ComboBox_Start_Time.SelectedItem = "3:00 PM"
                    Forms.Form1.Start_Shoot_Countdown.PerformClick()
                End Sub)
         Ui.Shown(Function() Forms.Form3)
@@ -16,13 +16,13 @@ Public Class CountdownTests
         Ui.Midday()
         Dim picked = Ui.Run(Function()
                                 Dim before = Microsoft.VisualBasic.Timer
-                                Forms.Form1.ComboBox1.SelectedItem = "4:00 PM"
+                                Forms.Form1.ComboBox_Start_Time.SelectedItem = "4:00 PM"
                                 Return {Forms.Form1.Calculated_TTS_Label.Text, CStr(16 * 3600 - before), CStr(16 * 3600 - Microsoft.VisualBasic.Timer)}
                             End Function)
         Dim possible = picked.Skip(1).Select(Function(left) TimeSpan.FromSeconds(CInt(CDbl(left)))).
             Select(Function(left) String.Format("SHOOT WILL BEGIN IN: {0}:{1:00}:{2:00}", left.Hours, left.Minutes, left.Seconds))
         Assert.Contains(picked(0), possible)
-        Ui.Post(Sub() Forms.Form1.ComboBox1.SelectedItem = "7:00 AM")
+        Ui.Post(Sub() Forms.Form1.ComboBox_Start_Time.SelectedItem = "7:00 AM")
         Assert.EndsWith(": The time you select must be later than the present time of day", Ui.Answer("OK"))
         StartCountdown()
         Ui.WaitFor(Function() Forms.Form3.TimeTillShootDisplay.Text Like "#:##:##")
@@ -56,8 +56,8 @@ Public Class CountdownTests
         Settings.Greeting2 = "TWO"
         Settings.Greeting5 = "FIVE"
         Ui.Run(Sub()
-                   Forms.Form1.CheckedListBox1.SetItemChecked(1, True)
-                   Forms.Form1.CheckedListBox1.SetItemChecked(4, True)
+                   Forms.Form1.CheckedListBox_Greetings.SetItemChecked(1, True)
+                   Forms.Form1.CheckedListBox_Greetings.SetItemChecked(4, True)
                    Forms.Form1.ShowGreetingYesNoComboBox.SelectedItem = "YES"
                End Sub)
         Try
@@ -73,8 +73,8 @@ Public Class CountdownTests
             Assert.Equal({"TWO", "FIVE", "TWO"}, break.Take(3))
         Finally
             Ui.Run(Sub()
-                       Forms.Form1.CheckedListBox1.SetItemChecked(1, False)
-                       Forms.Form1.CheckedListBox1.SetItemChecked(4, False)
+                       Forms.Form1.CheckedListBox_Greetings.SetItemChecked(1, False)
+                       Forms.Form1.CheckedListBox_Greetings.SetItemChecked(4, False)
                        Forms.Form1.ShowGreetingYesNoComboBox.SelectedItem = "NO"
                    End Sub)
         End Try

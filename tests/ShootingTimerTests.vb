@@ -13,7 +13,7 @@ Public Class ShootingTimerTests
                    Ui.Press(Forms.Form4, Keys.S)
                End Sub)
         For line = 1 To lines
-            Ui.WaitFor(Function() Forms.Form4.Button1.Enabled)
+            Ui.WaitFor(Function() Forms.Form4.Next_Line.Enabled)
             Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.N))
         Next
         Ui.WaitFor(Function() Forms.Form4.Return_to_Menu.Visible AndAlso Not Forms.Form4.AorB_Timer.Enabled)
@@ -99,7 +99,7 @@ Public Class ShootingTimerTests
         Ui.Run(Sub() Forms.Form1.SETUP.PerformClick())
         Ui.Shown(Function() Forms.Form4)
         Ui.Run(Sub() Ui.Press(Forms.Form4, Keys.S))
-        Ui.WaitFor(Function() Forms.Form4.Button1.Enabled)
+        Ui.WaitFor(Function() Forms.Form4.Next_Line.Enabled)
         Dim paused = Ui.Run(Function()
                                 Ui.Press(Forms.Form4, Keys.P)
                                 Dim whilePaused = Forms.Form4.Online_Timer.Enabled & " " & Forms.Form4.Pause.Text
