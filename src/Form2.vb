@@ -298,7 +298,7 @@ Public Class Form2
     ''' on each step because no messages are processed during Sleep.
     ''' </summary>
     Private Sub Makeup_Fade_In()
-        Cursor.Clip = Makeup_Startup.Shape1
+        Cursor.Clip = Makeup_Startup.Dialog_Area
         Return_to_Shoot.Enabled = False
         Makeup_Startup.Show()
         Dim i As Integer

@@ -17,7 +17,7 @@ Public Class Form3
     Dim TTS_SecondValue As Integer = 0
     Dim EscapeHandler As String
     Dim ClockDisplayOnOff As Boolean = True
-    Dim ClockDisplayOnOffFalse As Boolean = False
+    Dim ClockDisplayOnOffLastTick As Boolean = False
     Dim Scroll_Counter_True As Boolean = False
 
     Dim DisplayedTime As Date ' Used to derive the Minute & second value for the displayed time
@@ -172,13 +172,13 @@ Public Class Form3
             TimeTillShootDisplay.Visible = True
         End If
         ' This is true only on the tick the clock phase ends, so each greeting window picks one
-        ' new message. ClockDisplayOnOffFalse holds the previous tick's value.
-        If ClockDisplayOnOff = False And ClockDisplayOnOffFalse = True Then
+        ' new message.
+        If ClockDisplayOnOff = False And ClockDisplayOnOffLastTick = True Then
             Scroll_Counter_True = True
         Else
             Scroll_Counter_True = False
         End If
-        ClockDisplayOnOffFalse = ClockDisplayOnOff
+        ClockDisplayOnOffLastTick = ClockDisplayOnOff
     End Sub
     Private Sub Greet_Scroll()
         If Scroll_Counter_True = True Then

@@ -5,7 +5,7 @@ Public Class Form5
     Dim Break_Scroll_Time_Left As Int16
     Dim ClockDisplayOnOff As Boolean = True
     Dim ClockDisplayOnOffTrue As Boolean
-    Dim ClockDisplayOnOffFalse As Boolean
+    Dim ClockDisplayOnOffLastTick As Boolean
     Dim Show_Greeting As Boolean = False
     Dim Break_Time_Display_Value As Date
     Dim Break_SecondValue As Integer
@@ -297,14 +297,14 @@ Public Class Form5
         End If
         ' True only on the tick the display turns from clock to greeting, so each greeting period
         ' advances to one new greeting.
-        If ClockDisplayOnOff = False And ClockDisplayOnOffFalse = True Then
+        If ClockDisplayOnOff = False And ClockDisplayOnOffLastTick = True Then
             Scroll_Counter_True = True
         Else
             Scroll_Counter_True = False
         End If
 
         ' Keeps this tick's state for the comparison on the next tick.
-        ClockDisplayOnOffFalse = ClockDisplayOnOff
+        ClockDisplayOnOffLastTick = ClockDisplayOnOff
 
     End Sub
 

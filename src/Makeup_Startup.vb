@@ -1,8 +1,8 @@
 Imports System.Media
 Public Class Makeup_Startup
-    Public Shape1 As Rectangle
-    Public Shape2 As Rectangle
-    Public Shape3 As Rectangle
+    Public Dialog_Area As Rectangle
+    Public Form2_Area As Rectangle
+    Public Screen_Area As Rectangle
     ''' <summary>
     ''' Only S, X and the top-row digits 1 to 6 are handled; keypad digits send other key codes and
     ''' do nothing. Online seconds can only be chosen with the mouse.
@@ -26,7 +26,7 @@ Public Class Makeup_Startup
             ElseIf e.KeyCode = Keys.X Then
                 ' The pointer is released before the dialog closes so it is not left confined to
                 ' where the dialog was.
-                Cursor.Clip = Shape3
+                Cursor.Clip = Screen_Area
                 Me.Close()
                 Form4.Show()
                 Form2.Close()
@@ -40,22 +40,22 @@ Public Class Makeup_Startup
         ' reach the shared values and Form2's display.
         ArrowsRadioButton1.Checked = True
         OnlineRadioButton2.Checked = True
-        Shape1.Location = New Point(Me.Location)
-        Shape2.Location = New Point(Form2.Location)
-        Shape1.Size = New Size(Me.Size)
-        Shape2.Size = New Size(Form2.Size)
-        ' Shape3 keeps location (0,0), so it spans intX by intY from the top-left corner.
-        Shape3.Size = New Size(intX, intY)
+        Dialog_Area.Location = Me.Location
+        Form2_Area.Location = Form2.Location
+        Dialog_Area.Size = Me.Size
+        Form2_Area.Size = Form2.Size
+        ' Screen_Area keeps location (0,0), so it spans intX by intY from the top-left corner.
+        Screen_Area.Size = New Size(intX, intY)
         ' Cursor.Clip uses screen coordinates, which match a top-level form's Location.
-        Cursor.Clip = Shape1
+        Cursor.Clip = Dialog_Area
     End Sub
     Private Sub START_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles START.Click
         Makeup_Fade()
-        Cursor.Clip = Shape3
+        Cursor.Clip = Screen_Area
         Form2.Makeup_Timer_Start()
     End Sub
     Private Sub ReturnButton_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ReturnButton.Click
-        Cursor.Clip = Shape3
+        Cursor.Clip = Screen_Area
         Me.Close()
         Form4.Show()
         Form2.Close()
@@ -111,6 +111,6 @@ Public Class Makeup_Startup
         Form2.Activate() : Me.DialogResult = DialogResult.OK : Me.Hide()
     End Sub
     Public Sub Cursor_Clip_Routine()
-        Cursor.Clip = Shape1
+        Cursor.Clip = Dialog_Area
     End Sub
 End Class
