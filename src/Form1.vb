@@ -607,7 +607,6 @@ Public Class Form1
         Greeting_5.Checked = False
         Greeting_6.Checked = False
         Greeting_Textbox.Text = ""
-        Greeting_Textbox.Text = ""
     End Sub
 
     Private Sub Greeting_Textbox_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Greeting_Textbox.TextChanged
@@ -682,7 +681,7 @@ Public Class Form1
 
         ' Keeps the wave-out volume as it was at startup in InitialVolume, so Volume_Control_Save
         ' can put it back on exit.
-        Dim Volume As Integer = waveOutGetVolume(0, InitialVolume)
+        waveOutGetVolume(0, InitialVolume)
         Buzzer_Level = My.Settings.Buzzer_Setting
         Voice_Level = My.Settings.Voice_Setting
         ' Setting Text to the saved level selects the item with that label. This overrides the
@@ -701,7 +700,7 @@ Public Class Form1
 
     Private Sub Initialize_All_Buzzers()
 
-        x = waveOutSetVolume(0, &H1000100)
+        x = waveOutSetVolume(0, BuzzerInitializeVolume)
         My.Computer.Audio.Play(My.Resources.BUZZER_2, AudioPlayMode.WaitToComplete)
 
     End Sub

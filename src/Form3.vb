@@ -67,7 +67,7 @@ Public Class Form3
         ' Microsoft.VisualBasic.Timer gives seconds since midnight, so a 9:30 start (34200) at
         ' 9:00:00 leaves 1800 seconds. A start time earlier today comes out negative, since there
         ' is no rollover to the next day.
-        Time_Till_Shoot_Begins = CInt(Time_of_Shoot_Seconds - Microsoft.VisualBasic.Timer) 'Time Till Shoot Begins, given in seconds.
+        Time_Till_Shoot_Begins = Time_of_Shoot_Seconds - Microsoft.VisualBasic.Timer 'Time Till Shoot Begins, given in seconds.
 
         If Time_Till_Shoot_Begins < 0 Then
             MsgBox("The time you select must be later than the present time of day")

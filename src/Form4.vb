@@ -215,8 +215,7 @@ Early_Exit_Reset:
         Restart_Constant = MessageBox.Show(Me, "Confirm Line Restart", "Line Restart Warning", MessageBoxButtons.YesNo)
         Me.Focus()
 
-        ' 6 is DialogResult.Yes.
-        If Restart_Constant = 6 Then
+        If Restart_Constant = DialogResult.Yes Then
             Yes_Restart_Line()
         Else
             No_Restart_Line()
@@ -736,8 +735,8 @@ Early_Exit_Reset:
         EscapeHandler = MessageBox.Show(Me, "Do you want to end the timer program?", "Timer Terminate Warning", MessageBoxButtons.YesNo)
         Me.Focus()
 
-        ' 6 is Yes. End stops the application at once without running Dispose or Finalize.
-        If EscapeHandler = 6 Then
+        ' End stops the application at once without running Dispose or Finalize.
+        If EscapeHandler = DialogResult.Yes Then
             End
         End If
 

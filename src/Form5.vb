@@ -36,7 +36,7 @@ Public Class Form5
 
     Private Sub Form5_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
-        Break_Scroll_Counter = CType(Form1.ComboBox_Greeting_Seconds.SelectedItem, Short)
+        Break_Scroll_Counter = Form1.ComboBox_Greeting_Seconds.SelectedItem
         Me.KeyPreview = True
         ' A zero size leaves the button on the form and enabled while nothing of it shows.
         EscapeButton.Size = New Drawing.Size(0, 0)
@@ -122,15 +122,15 @@ Public Class Form5
         ' Green above two minutes, yellow from 120 seconds down, red only on the last tick at
         ' zero.
         If Break_Time_Second_Left > 120 Then
-            Me.BackColor = CType(Green, Drawing.Color)
+            Me.BackColor = Green
         End If
 
         If Break_Time_Second_Left <= 120 Then
-            Me.BackColor = CType(Yellow, Drawing.Color)
+            Me.BackColor = Yellow
         End If
 
         If Break_Time_Second_Left = 0 Then
-            Me.BackColor = CType(Red, Drawing.Color)
+            Me.BackColor = Red
         End If
 
 
