@@ -11,7 +11,7 @@ Public Class CountdownTests
     End Sub
 
     <Fact>
-    Public Sub J6_StartTimeShowsTheTimeLeftAndTheCountdownOpens()
+    Public Sub StartTimeShowsTheTimeLeftAndTheCountdownOpens()
         Ui.Home()
         Ui.Midday()
         Dim picked = Ui.Run(Function()

@@ -1,7 +1,7 @@
 ''' <summary>The makeup end (Makeup_Startup, Form2) and the break timer (Form5), both opened from Form4.</summary>
 Public Class MakeupAndBreakTests
     <Fact>
-    Public Sub J8_MakeupEndCountsItsShareOfTheEndThenTheDialogComesBack()
+    Public Sub MakeupEndCountsItsShareOfTheEndThenTheDialogComesBack()
         Ui.Home()
         Ui.OpenTimer()
         Dim shown = Ui.Record(Function() Forms.Form2.Shooting_Time_Display)
@@ -47,7 +47,7 @@ Public Class MakeupAndBreakTests
     End Sub
 
     <Fact>
-    Public Sub J9_BreakCountsGreenThenYellowFromTwoMinutesAndReturnsAtZero()
+    Public Sub BreakCountsGreenThenYellowFromTwoMinutesAndReturnsAtZero()
         OpenBreak("05")
         Dim shown = Ui.Record(Function() Forms.Form5.Big_Break_Time_Display, Function() Forms.Form5)
         Ui.Run(Sub() Ui.Press(Forms.Form5, Keys.S))

@@ -7,7 +7,7 @@ Public Class MatchRoundTests
     End Sub
 
     <Fact>
-    Public Sub J10_ArchersAlternateThreeArrowsEachThenFinished()
+    Public Sub ArchersAlternateThreeArrowsEachThenFinished()
         OpenMatch()
         Dim first = Ui.Run(Function() Ui.Fold(Forms.Match_Round.Archer_Arrow_Label.Text))
         Dim shooters = Ui.Record(Function() Forms.Match_Round.Archer_Arrow_Label)

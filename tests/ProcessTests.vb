@@ -9,20 +9,20 @@ Public Class ProcessTests
     End Function
 
     <Fact>
-    Public Sub J1_StartOpensSetupMenuWithFitaIndoorValues()
+    Public Sub StartOpensSetupMenuWithFitaIndoorValues()
         Dim shown = Report()
         Assert.Equal({"TIMER SETUP MENU", "20", "3", "20", "120"}, shown.Take(5))
     End Sub
 
     <Fact>
-    Public Sub J11_EscapeYesEndsTheProgram()
+    Public Sub EscapeYesEndsTheProgram()
         Dim output = Ui.RunChild("escape")
         Assert.Contains("Timer Terminate Warning: Do you want to end the timer program?", output)
         Assert.DoesNotContain("still running", output)
     End Sub
 
     <Fact>
-    Public Sub J12_ExitRestoresWaveOutLevelAndSavesVolumeLevels()
+    Public Sub ExitRestoresWaveOutLevelAndSavesVolumeLevels()
         Dim output = Ui.RunChild("exit")
         Assert.Contains("level 12345678", output)
         Assert.DoesNotContain("still running", output)

@@ -6,7 +6,7 @@ Public Class SetupMenuTests
     End Function
 
     <Fact>
-    Public Sub J2_AutomaticSetupsFillTheFieldsAndTheTimersValues()
+    Public Sub AutomaticSetupsFillTheFieldsAndTheTimersValues()
         Ui.Home()
         Dim setups As New Dictionary(Of String, String) From {
             {"NFAA_RadioButton", "12 1 0 5 240 20 60 NO NO A & B B / 2 YES 2"},
@@ -25,7 +25,7 @@ Public Class SetupMenuTests
     End Sub
 
     <Fact>
-    Public Sub J3_ManualSetupSetsTheTimersValues()
+    Public Sub ManualSetupSetsTheTimersValues()
         Ui.Home()
         Dim shown = Ui.Run(Function()
                                Dim form = Forms.Form1
@@ -102,7 +102,7 @@ Public Class SetupMenuTests
     End Sub
 
     <Fact>
-    Public Sub J5_TestVolumeLevelsSetsTheWaveOutLevelBeforeEachSound()
+    Public Sub TestVolumeLevelsSetsTheWaveOutLevelBeforeEachSound()
         Ui.Home()
         Ui.TestVolumeLevels(3, 5)
         ' The voice, level 5, plays last: 25 x 655.35 on both channels.
@@ -119,7 +119,7 @@ Public Class SetupMenuTests
     End Sub
 
     <Fact>
-    Public Sub J4_GreetingsLoadSaveAndClear()
+    Public Sub GreetingsLoadSaveAndClear()
         Ui.Home()
         Dim shown = Ui.Run(Function()
                                Dim form = Forms.Form1

@@ -25,7 +25,7 @@ Public Class ShootingTimerTests
     End Function
 
     <Fact>
-    Public Sub J7_SStartsTheWalkUpThenTheShootingCountForEachLineOfTheEnd()
+    Public Sub SStartsTheWalkUpThenTheShootingCountForEachLineOfTheEnd()
         Ui.Home()
         Dim shown = Ui.Record(Function() Forms.Form4.Shooting_Time_Display, Function() Forms.Form4)
         Ui.OpenTimer()
