@@ -27,7 +27,7 @@ Partial Class Form3
         Me.TTS_Countdown_Timer = New System.Windows.Forms.Timer(Me.components)
         Me.ReallyBigBreakTimeDisplay = New System.Windows.Forms.Label()
         Me.EscapeButton = New System.Windows.Forms.Button()
-        Me.Timer = New System.Windows.Forms.Button()
+        Me.Tournament_Timer = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'TimeTillShootDisplay
@@ -103,15 +103,15 @@ Partial Class Form3
         Me.EscapeButton.Text = "Escape"
         Me.EscapeButton.UseVisualStyleBackColor = True
         '
-        'Timer
+        'Tournament_Timer
         '
-        Me.Timer.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Timer.Location = New System.Drawing.Point(752, 728)
-        Me.Timer.Name = "Timer"
-        Me.Timer.Size = New System.Drawing.Size(140, 22)
-        Me.Timer.TabIndex = 38
-        Me.Timer.Text = "TOURNAMENT TIMER"
-        Me.Timer.UseVisualStyleBackColor = True
+        Me.Tournament_Timer.Font = New System.Drawing.Font("Arial", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Tournament_Timer.Location = New System.Drawing.Point(752, 728)
+        Me.Tournament_Timer.Name = "Tournament_Timer"
+        Me.Tournament_Timer.Size = New System.Drawing.Size(140, 22)
+        Me.Tournament_Timer.TabIndex = 38
+        Me.Tournament_Timer.Text = "TOURNAMENT TIMER"
+        Me.Tournament_Timer.UseVisualStyleBackColor = True
         '
         'Form3
         '
@@ -121,7 +121,7 @@ Partial Class Form3
         Me.CancelButton = Me.EscapeButton
         Me.ClientSize = New System.Drawing.Size(1016, 760)
         Me.ControlBox = False
-        Me.Controls.Add(Me.Timer)
+        Me.Controls.Add(Me.Tournament_Timer)
         Me.Controls.Add(Me.EscapeButton)
         Me.Controls.Add(Me.ReturnToMenu)
         Me.Controls.Add(Me.TillShootMessage)
@@ -145,5 +145,5 @@ Partial Class Form3
     Friend WithEvents TTS_Countdown_Timer As System.Windows.Forms.Timer
     Friend WithEvents ReallyBigBreakTimeDisplay As System.Windows.Forms.Label
     Friend WithEvents EscapeButton As System.Windows.Forms.Button
-    Friend WithEvents Timer As System.Windows.Forms.Button
+    Friend WithEvents Tournament_Timer As System.Windows.Forms.Button
 End Class

@@ -29,7 +29,7 @@ Public Class Form3
     Private Sub Form3_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         ReturnToMenu.FlatStyle = FlatStyle.Flat
-        Timer.FlatStyle = FlatStyle.Flat
+        Tournament_Timer.FlatStyle = FlatStyle.Flat
 
 
         ReallyBigBreakTimeDisplay.Visible = False
@@ -229,7 +229,7 @@ Public Class Form3
         End If
     End Sub
 
-    Private Sub Timer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer.Click
+    Private Sub Tournament_Timer_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Tournament_Timer.Click
         Form1.Greet_Scroll_Timer.Enabled = False
         Scroll_Counter = 0
         Time_Till_Shoot_Begins = 0

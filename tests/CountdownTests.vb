@@ -30,7 +30,7 @@ Public Class CountdownTests
         Ui.Run(Sub() Forms.Form3.ReturnToMenu.PerformClick())
         Ui.Shown(Function() Forms.Form1)
         StartCountdown()
-        Ui.Run(Sub() Forms.Form3.Timer.PerformClick())
+        Ui.Run(Sub() Forms.Form3.Tournament_Timer.PerformClick())
         Ui.Shown(Function() Forms.Form4)
     End Sub
 
